@@ -1,0 +1,14 @@
+Option Explicit On
+
+Imports System.Windows.Forms
+Partial Public Class Form_SMTM
+    Friend DateGridX As DataGridViewQJZ, KHname As String, KHID As Long
+
+    ''' <summary>
+    ''' Wired to ButtonX1 through Handles; renaming that control breaks the link.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        CloseForm()
+    End Sub
+
+End Class

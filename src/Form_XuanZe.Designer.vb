@@ -1,0 +1,32 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class Form_XuanZe
+    Inherits DevComponents.DotNetBar.Office2007Form
+#Region "Windows 窗体设计器生成的代码 "
+    Public Sub New()
+        MyBase.New()
+        'Windows 窗体设计器要求的调用
+        InitializeComponent()
+    End Sub
+    'Form 重写 Dispose 以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    'Windows 窗体设计器所必需的
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Private components As System.ComponentModel.IContainer
+    '注意: 以下过程为 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxX1 As DevComponents.DotNetBar.Controls.CheckBoxX
+
+#End Region 
+End Class

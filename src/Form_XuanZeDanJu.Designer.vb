@@ -1,0 +1,29 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class Form_XuanZeDanJu
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+#Region "Windows 窗体设计器生成的代码 "
+    <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+        MyBase.New()
+
+        InitializeComponent()
+
+    End Sub
+    <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+    '注意: 以下过程为 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupPanelA As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents ButtonX_Close As DevComponents.DotNetBar.ButtonX
+#End Region
+
+End Class

@@ -1,0 +1,13 @@
+Imports System.Data.OleDb
+Imports PSBillingX.psbinterface
+Partial Public Class PSBmain
+    Inherits DevComponents.DotNetBar.Office2007Form
+    Private blnIsOperate, blnHasModule, blnCopy As Boolean
+
+    ''' <summary>
+    ''' Runs once, before the first PSBmain instance or shared member is used.
+    ''' </summary>
+    Shared Sub New()
+        psbillingX.Startup()
+    End Sub
+End Class

@@ -1,0 +1,91 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UserControl_HX
+    Inherits DevComponents.DotNetBar.PanelX
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Bar_01 As DevComponents.DotNetBar.Bar
+    Friend WithEvents ButtonItem_ChaZhao As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer_KH As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_KHMC As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_FZR As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem8 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_JinEr As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem10 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents Bar_02 As DevComponents.DotNetBar.Bar
+    Friend WithEvents LabelItem3 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ComboBoxItem1 As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem
+    Friend WithEvents LabelItem4 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_QianKuan As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem6 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents LabelItem7 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ButtonItem_QX1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_QX2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DataGridViewX_JSD As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ButtonX_HeXiao As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ControlContainerItem_HX As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Bar_QD As DevComponents.DotNetBar.Bar
+    Friend WithEvents LabelItem5 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_QDname As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents DataGridViewX_QingDan As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ExpandableSplitter1 As DevComponents.DotNetBar.ExpandableSplitter
+    Friend WithEvents TextBoxX_SX As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents ItemContainerB As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents LabelItem11 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ControlContainerItem_SX As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents LabelItem9 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem12 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_ZL As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem14 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ItemContainerA As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents QD_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_XuHao As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_LeiXing As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_MingCheng As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_GuiGe As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_ChangDu As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_KuanDu As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_ShuLiang As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_MianJi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_DanWei As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_FuJia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_CaiLiao As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_DanJia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_JinEr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QD_ShuoMing As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelItem_Date As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ComboBoxItem_Date As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents LabelItem13 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ControlContainerItem1 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents DateTimeInput_01 As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents DateTimeInput_02 As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelItem15 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ControlContainerItem2 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ButtonItem_SX As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem16 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem_YuCun As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ComboItem2 As DevComponents.Editors.ComboItem
+    Friend WithEvents JSD_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents JSD_XuHao As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents XuanZe As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents BSA_number As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NS_mode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NS_total As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NS_YingShou As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NS_YiShou As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BSA_pickup As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BSA_date1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BSA_man1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BSA_readme As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GJXX As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ButtonItemHXJL As DevComponents.DotNetBar.ButtonItem
+End Class
