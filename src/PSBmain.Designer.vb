@@ -19,6 +19,240 @@ Partial Class PSBmain
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuBar = New DevComponents.DotNetBar.Bar()
+        Me.ToolBar = New DevComponents.DotNetBar.Bar()
+        Me.GongNengBar = New DevComponents.DotNetBar.Bar()
+        Me.StatusBar = New DevComponents.DotNetBar.Bar()
+        Me.MainBarDockSite = New DevComponents.DotNetBar.DockSite()
+        Me.PanelDockContainer_YWKD = New DevComponents.DotNetBar.PanelDockContainer()
+        Me.PanelDockContainer_XFHZ = New DevComponents.DotNetBar.PanelDockContainer()
+        Me.MenuItem_XiTong = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuIten_XiTong_YeWuZiLiao = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuIten_XiTong_Exit = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_YW = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuItem_YW_YWKD = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuItem_KH = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuItem_KH_KHCZ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_TJ = New DevComponents.DotNetBar.ButtonItem()
+        Me.MenuItem_TJ_XFHZ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_GJ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_GJ_KZZB = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_GJ_CCJGJSQ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_GJ_TX = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_GJ_DSK = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_SJ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_SJ_SZ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ToolItem_JiZhangBen = New DevComponents.DotNetBar.ButtonItem()
+        Me.ToolItem_CCJSQ = New DevComponents.DotNetBar.ButtonItem()
+        Me.ToolItem_TiXing = New DevComponents.DotNetBar.ButtonItem()
+        Me.GongNengBar_YeWuKaiDan = New DevComponents.DotNetBar.ButtonItem()
+        Me.GongNengBar_KeHuChongZhi = New DevComponents.DotNetBar.ButtonItem()
+        Me.GongNengBar_XFHZ = New DevComponents.DotNetBar.ButtonItem()
+        Me.LabelItem_LoginName = New DevComponents.DotNetBar.LabelItem()
+        Me.LabelItem_Date = New DevComponents.DotNetBar.LabelItem()
+        Me.MainBarDockSite.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuBar
+        '
+        Me.MenuBar.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MenuBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuItem_XiTong, Me.ButtonItem_YW, Me.MenuItem_KH, Me.ButtonItem_TJ, Me.ButtonItem_GJ, Me.ButtonItem_SJ})
+        Me.MenuBar.Name = "MenuBar"
+        Me.MenuBar.BarType = DevComponents.DotNetBar.eBarType.MenuBar
+        Me.MenuBar.TabStop = False
+        '
+        'MenuItem_XiTong
+        '
+        Me.MenuItem_XiTong.Name = "MenuItem_XiTong"
+        Me.MenuItem_XiTong.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuIten_XiTong_YeWuZiLiao, Me.MenuIten_XiTong_Exit})
+        Me.MenuItem_XiTong.Text = "系统"
+        '
+        'MenuIten_XiTong_YeWuZiLiao
+        '
+        Me.MenuIten_XiTong_YeWuZiLiao.Name = "MenuIten_XiTong_YeWuZiLiao"
+        Me.MenuIten_XiTong_YeWuZiLiao.Text = "业务资料"
+        '
+        'MenuIten_XiTong_Exit
+        '
+        Me.MenuIten_XiTong_Exit.Name = "MenuIten_XiTong_Exit"
+        Me.MenuIten_XiTong_Exit.Text = "退出"
+        '
+        'ButtonItem_YW
+        '
+        Me.ButtonItem_YW.Name = "ButtonItem_YW"
+        Me.ButtonItem_YW.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuItem_YW_YWKD})
+        Me.ButtonItem_YW.Text = "业务"
+        '
+        'MenuItem_YW_YWKD
+        '
+        Me.MenuItem_YW_YWKD.Name = "MenuItem_YW_YWKD"
+        Me.MenuItem_YW_YWKD.Text = "业务开单"
+        '
+        'MenuItem_KH
+        '
+        Me.MenuItem_KH.Name = "MenuItem_KH"
+        Me.MenuItem_KH.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuItem_KH_KHCZ})
+        Me.MenuItem_KH.Text = "客户"
+        '
+        'MenuItem_KH_KHCZ
+        '
+        Me.MenuItem_KH_KHCZ.Name = "MenuItem_KH_KHCZ"
+        Me.MenuItem_KH_KHCZ.Text = "客户充值"
+        '
+        'ButtonItem_TJ
+        '
+        Me.ButtonItem_TJ.Name = "ButtonItem_TJ"
+        Me.ButtonItem_TJ.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuItem_TJ_XFHZ})
+        Me.ButtonItem_TJ.Text = "统计"
+        '
+        'MenuItem_TJ_XFHZ
+        '
+        Me.MenuItem_TJ_XFHZ.Name = "MenuItem_TJ_XFHZ"
+        Me.MenuItem_TJ_XFHZ.Text = "消费汇总"
+        '
+        'ButtonItem_GJ
+        '
+        Me.ButtonItem_GJ.Name = "ButtonItem_GJ"
+        Me.ButtonItem_GJ.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_GJ_KZZB, Me.ButtonItem_GJ_CCJGJSQ, Me.ButtonItem_GJ_TX, Me.ButtonItem_GJ_DSK})
+        Me.ButtonItem_GJ.Text = "工具"
+        '
+        'ButtonItem_GJ_KZZB
+        '
+        Me.ButtonItem_GJ_KZZB.Name = "ButtonItem_GJ_KZZB"
+        Me.ButtonItem_GJ_KZZB.Text = "开支账本"
+        '
+        'ButtonItem_GJ_CCJGJSQ
+        '
+        Me.ButtonItem_GJ_CCJGJSQ.Name = "ButtonItem_GJ_CCJGJSQ"
+        Me.ButtonItem_GJ_CCJGJSQ.Text = "尺寸价格计算器"
+        '
+        'ButtonItem_GJ_TX
+        '
+        Me.ButtonItem_GJ_TX.Name = "ButtonItem_GJ_TX"
+        Me.ButtonItem_GJ_TX.Text = "提醒"
+        '
+        'ButtonItem_GJ_DSK
+        '
+        Me.ButtonItem_GJ_DSK.Name = "ButtonItem_GJ_DSK"
+        Me.ButtonItem_GJ_DSK.Text = "审计数款"
+        '
+        'ButtonItem_SJ
+        '
+        Me.ButtonItem_SJ.Name = "ButtonItem_SJ"
+        Me.ButtonItem_SJ.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_SJ_SZ})
+        Me.ButtonItem_SJ.Text = "数据"
+        '
+        'ButtonItem_SJ_SZ
+        '
+        Me.ButtonItem_SJ_SZ.Name = "ButtonItem_SJ_SZ"
+        Me.ButtonItem_SJ_SZ.Text = "设置"
+        '
+        'ToolBar
+        '
+        Me.ToolBar.Dock = System.Windows.Forms.DockStyle.Top
+        Me.ToolBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ToolItem_JiZhangBen, Me.ToolItem_CCJSQ, Me.ToolItem_TiXing})
+        Me.ToolBar.Name = "ToolBar"
+        Me.ToolBar.TabStop = False
+        '
+        'ToolItem_JiZhangBen
+        '
+        Me.ToolItem_JiZhangBen.Name = "ToolItem_JiZhangBen"
+        Me.ToolItem_JiZhangBen.Text = "记账本"
+        '
+        'ToolItem_CCJSQ
+        '
+        Me.ToolItem_CCJSQ.Name = "ToolItem_CCJSQ"
+        Me.ToolItem_CCJSQ.Text = "尺寸计算"
+        '
+        'ToolItem_TiXing
+        '
+        Me.ToolItem_TiXing.Name = "ToolItem_TiXing"
+        Me.ToolItem_TiXing.Text = "提醒"
+        '
+        'GongNengBar
+        '
+        Me.GongNengBar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GongNengBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.GongNengBar_YeWuKaiDan, Me.GongNengBar_KeHuChongZhi, Me.GongNengBar_XFHZ})
+        Me.GongNengBar.Name = "GongNengBar"
+        Me.GongNengBar.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
+        Me.GongNengBar.TabStop = False
+        '
+        'GongNengBar_YeWuKaiDan
+        '
+        Me.GongNengBar_YeWuKaiDan.Name = "GongNengBar_YeWuKaiDan"
+        Me.GongNengBar_YeWuKaiDan.Text = "业务开单"
+        '
+        'GongNengBar_KeHuChongZhi
+        '
+        Me.GongNengBar_KeHuChongZhi.Name = "GongNengBar_KeHuChongZhi"
+        Me.GongNengBar_KeHuChongZhi.Text = "客户充值"
+        '
+        'GongNengBar_XFHZ
+        '
+        Me.GongNengBar_XFHZ.Name = "GongNengBar_XFHZ"
+        Me.GongNengBar_XFHZ.Text = "消费汇总"
+        '
+        'StatusBar
+        '
+        Me.StatusBar.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.LabelItem_LoginName, Me.LabelItem_Date})
+        Me.StatusBar.Name = "StatusBar"
+        Me.StatusBar.BarType = DevComponents.DotNetBar.eBarType.StatusBar
+        Me.StatusBar.TabStop = False
+        '
+        'LabelItem_LoginName
+        '
+        Me.LabelItem_LoginName.Name = "LabelItem_LoginName"
+        Me.LabelItem_LoginName.Text = "操作员"
+        '
+        'LabelItem_Date
+        '
+        Me.LabelItem_Date.Name = "LabelItem_Date"
+        Me.LabelItem_Date.Text = "日期"
+        '
+        'MainBarDockSite
+        '
+        Me.MainBarDockSite.Controls.Add(Me.PanelDockContainer_YWKD)
+        Me.MainBarDockSite.Controls.Add(Me.PanelDockContainer_XFHZ)
+        Me.MainBarDockSite.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainBarDockSite.Name = "MainBarDockSite"
+        Me.MainBarDockSite.TabIndex = 0
+        '
+        'PanelDockContainer_YWKD
+        '
+        Me.PanelDockContainer_YWKD.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelDockContainer_YWKD.Name = "PanelDockContainer_YWKD"
+        Me.PanelDockContainer_YWKD.Visible = False
+        '
+        'PanelDockContainer_XFHZ
+        '
+        Me.PanelDockContainer_XFHZ.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelDockContainer_XFHZ.Name = "PanelDockContainer_XFHZ"
+        Me.PanelDockContainer_XFHZ.Visible = False
+        '
+        'PSBmain
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1000, 650)
+        Me.Controls.Add(Me.MainBarDockSite)
+        Me.Controls.Add(Me.GongNengBar)
+        Me.Controls.Add(Me.ToolBar)
+        Me.Controls.Add(Me.MenuBar)
+        Me.Controls.Add(Me.StatusBar)
+        Me.Name = "PSBmain"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "印刷业务开单"
+        Me.MainBarDockSite.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents StatusBar As DevComponents.DotNetBar.Bar
     Friend WithEvents LabelItem_LoginName As DevComponents.DotNetBar.LabelItem
     Friend WithEvents DotNetBarManager1 As DevComponents.DotNetBar.DotNetBarManager

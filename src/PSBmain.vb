@@ -10,4 +10,8 @@ Partial Public Class PSBmain
     Shared Sub New()
         psbillingX.Startup()
     End Sub
+
+    Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
+        Me.Close()
+    End Sub
 End Class
