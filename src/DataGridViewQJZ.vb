@@ -16,4 +16,14 @@ Public Class DataGridViewQJZ
     Private m_HeaderHeight As Integer
     Private m_CellBounds As System.Drawing.Rectangle
 
+    ''' <summary>Rows a page; 0 or less puts all rows on one page.</summary>
+    Public PageSize As Integer
+
+    ''' <summary>Pages that the grid's rows fill, PageSize rows a page, at least one.</summary>
+    Public Function GetPageCount() As Integer
+        Dim rows As Integer = RowCount - If(NewRowIndex >= 0, 1, 0)
+        If PageSize <= 0 OrElse rows <= 0 Then Return 1
+        Return (rows + PageSize - 1) \ PageSize
+    End Function
+
 End Class
