@@ -23,4 +23,25 @@ Public Class Form_JSQ
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' 像素尺寸(像素 / DPI 英寸, 1 英寸 = 0.0254 m)或直接输入的素材宽高(m), 按 LabelX14 的公式算出面积和总金额。
+    ''' 空白或非数字的输入不出结果。
+    ''' </summary>
+    Private Sub CalculateMianJi()
+        Dim pxW, pxH, dpi, w, h, sl, dj As Double
+        TextBox_MianJi.Text = ""
+        TextBox_ZJE.Text = ""
+        If TextBox_PxW.Text.Trim <> "" OrElse TextBox_PxH.Text.Trim <> "" Then
+            If Not (Double.TryParse(TextBox_PxW.Text, pxW) AndAlso Double.TryParse(TextBox_PxH.Text, pxH) AndAlso Double.TryParse(TextBox_Dpi.Text, dpi) AndAlso dpi > 0) Then Return
+            w = pxW / dpi * 0.0254
+            h = pxH / dpi * 0.0254
+            TextBox_PrintW.Text = Math.Round(w, 4)
+            TextBox_PrintH.Text = Math.Round(h, 4)
+        ElseIf Not (Double.TryParse(TextBox_PrintW.Text, w) AndAlso Double.TryParse(TextBox_PrintH.Text, h)) Then
+            Return
+        End If
+        TextBox_MianJi.Text = Math.Round(w * h, 3)
+        If Double.TryParse(TextBox_ShuLiang.Text, sl) AndAlso Double.TryParse(TextBox_DanJia.Text, dj) Then TextBox_ZJE.Text = (w * h * sl * dj).ToString("0.00")
+    End Sub
+
 End Class

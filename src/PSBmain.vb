@@ -14,4 +14,16 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub ButtonItem_GJ_CCJGJSQ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_CCJGJSQ.Click, ToolItem_CCJSQ.Click
+        Call New Form_JSQ().Show(Me)
+    End Sub
+
+    Private Sub ButtonItem_GJ_TX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_TX.Click, ToolItem_TiXing.Click
+        Call New FormTiXing().Show(Me)
+    End Sub
+
+    Private Sub MenuItem_KH_KHCZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_KH_KHCZ.Click, GongNengBar_KeHuChongZhi.Click
+        Call New Form_KeHuChongZhi().Show(Me)
+    End Sub
 End Class

@@ -497,6 +497,11 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A bar: menu bar, tool bar or status bar, on a ToolStrip.</summary>
     Public Class Bar
         Inherits ToolStrip
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Shadows ReadOnly Items As SubItemsCollection
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
@@ -600,6 +605,7 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits TextBox
         Public ReadOnly Property Border As New ElementStyle
         Public Property WatermarkText As String
+        Public Property PreventEnterBeep As Boolean
     End Class
 
     Public Class CheckBoxX
@@ -641,6 +647,8 @@ End Namespace
 Namespace DevComponents.DotNetBar.Ribbon
     Public Class RibbonClientPanel
         Inherits DevComponents.DotNetBar.PanelEx
+        Public ReadOnly Property StyleMouseDown As New DevComponents.DotNetBar.ElementStyle
+        Public ReadOnly Property StyleMouseOver As New DevComponents.DotNetBar.ElementStyle
     End Class
 End Namespace
 
