@@ -87,6 +87,14 @@ Namespace DevComponents.DotNetBar
 
     Public Class ButtonX
         Inherits Button
+        ''' <summary>Draws the caption itself: Mono leaves it out where a tall fallback font overflows the button.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Using f As New StringFormat(StringFormatFlags.NoClip) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center},
+                  b As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                e.Graphics.DrawString(Text, Font, b, ClientRectangle, f)
+            End Using
+        End Sub
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
         Public Property SymbolColor As Color
