@@ -26,5 +26,18 @@
     Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
     <CodeAnalysis.SuppressMessage("Microsoft.Globalization", "CA1303:请不要将文本作为本地化参数传递", MessageId:="System.Windows.Forms.Control.set_Text(System.String)")> _
     Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Form_WJM
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(400, 160)
+        Me.Name = "Form_WJM"
+        Me.Text = "文件名"
+        Me.ResumeLayout(False)
+
+    End Sub
 #End Region
 End Class

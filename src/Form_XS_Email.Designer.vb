@@ -65,5 +65,37 @@ Imports DevComponents.DotNetBar
     Friend WithEvents CheckBoxItem_XX3 As DevComponents.DotNetBar.CheckBoxItem
     Friend WithEvents CheckBoxItem_XX4 As DevComponents.DotNetBar.CheckBoxItem
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.Bar1 = New DevComponents.DotNetBar.Bar()
+        Me.ButtonItem_Close = New DevComponents.DotNetBar.ButtonItem()
+        Me.SuspendLayout()
+        '
+        'Bar1
+        '
+        Me.Bar1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_Close})
+        Me.Bar1.Location = New System.Drawing.Point(0, 0)
+        Me.Bar1.Name = "Bar1"
+        Me.Bar1.Size = New System.Drawing.Size(600, 25)
+        Me.Bar1.TabIndex = 0
+        Me.Bar1.Text = "Bar1"
+        '
+        'ButtonItem_Close
+        '
+        Me.ButtonItem_Close.Name = "ButtonItem_Close"
+        Me.ButtonItem_Close.Text = "关闭"
+        '
+        'Form_XS_Email
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 450)
+        Me.Controls.Add(Me.Bar1)
+        Me.Name = "Form_XS_Email"
+        Me.Text = "邮件"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
 #End Region 
 End Class

@@ -24,6 +24,19 @@
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
     Friend WithEvents GroupPanelA As DevComponents.DotNetBar.Controls.GroupPanel
     Friend WithEvents ButtonX_Close As DevComponents.DotNetBar.ButtonX
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Form_XuanZeDanJu
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(500, 360)
+        Me.Name = "Form_XuanZeDanJu"
+        Me.Text = "选择单据"
+        Me.ResumeLayout(False)
+
+    End Sub
 #End Region
 
 End Class

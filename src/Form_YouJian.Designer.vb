@@ -21,5 +21,18 @@
     '可以使用 Windows 窗体设计器修改它。
     '不要使用代码编辑器修改它。
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Form_YouJian
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 450)
+        Me.Name = "Form_YouJian"
+        Me.Text = "邮件"
+        Me.ResumeLayout(False)
+
+    End Sub
 #End Region
 End Class

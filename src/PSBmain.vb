@@ -14,4 +14,10 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub MenuItem_TJ_XFHZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_TJ_XFHZ.Click, GongNengBar_XFHZ.Click
+        If PanelDockContainer_XFHZ.Controls.Count = 0 Then PanelDockContainer_XFHZ.Controls.Add(New UserControl_XFHZ With {.Dock = DockStyle.Fill})
+        PanelDockContainer_XFHZ.Show()
+        PanelDockContainer_XFHZ.BringToFront()
+    End Sub
 End Class

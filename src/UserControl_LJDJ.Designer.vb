@@ -12,7 +12,7 @@ Partial Class UserControl_LJDJ
     Friend WithEvents LabelItem_KHMC As DevComponents.DotNetBar.LabelItem
     Friend WithEvents ControlContainerItem_KeHuMingCheng As DevComponents.DotNetBar.ControlContainerItem
     Friend WithEvents PanelEx_YeWu As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents DataGridViewX_YeWu As PSBy.DataGridViewQJZ
+    Friend WithEvents DataGridViewX_YeWu As DataGridViewQJZ
     Friend WithEvents Bar_YW As DevComponents.DotNetBar.Bar
     Friend WithEvents LabelItem5 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents CheckBoxItem_GuiGe As DevComponents.DotNetBar.CheckBoxItem
@@ -35,7 +35,7 @@ Partial Class UserControl_LJDJ
     Friend WithEvents ButtonItemZJ2 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItemZJ3 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItemZJ4 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents DataGridViewX_QingDan As PSBy.DataGridViewQJZ
+    Friend WithEvents DataGridViewX_QingDan As DataGridViewQJZ
     Friend WithEvents Bar_YWQD As DevComponents.DotNetBar.Bar
     Friend WithEvents TextBoxX_CD As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents TextBoxX_KD As DevComponents.DotNetBar.Controls.TextBoxX

@@ -25,6 +25,15 @@ Partial Public Class UserControl_XFHZ
         DateTimeInput2.Value = defaultDate
         MySetDataGridViewRowHeadersWidth(Me.DataGridViewQJZ_TJ) '设置行头自动适应宽度
     End Sub
+
+    Private Sub UserControl_XFHZ_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then InitializeView()
+    End Sub
+
+    ''' <summary>Sets the row-header width to fit the widest row number, the grid's row count.</summary>
+    Friend Shared Sub MySetDataGridViewRowHeadersWidth(ByVal grid As DataGridView)
+        grid.RowHeadersWidth = TextRenderer.MeasureText(grid.RowCount.ToString(), grid.Font).Width + 24
+    End Sub
     Public Structure Work
         Dim Sdate As Date
         Dim Edate As Date

@@ -228,6 +228,14 @@ Namespace DevComponents.DotNetBar
         Public Property SubItemsExpandWidth As Integer
         Public Property ImagePaddingWidth As Integer
         Public Property ButtonStyle As Integer
+        Public Property FontBold As Boolean
+            Get
+                Return ToolItem.Font.Bold
+            End Get
+            Set(ByVal value As Boolean)
+                ToolItem.Font = New Font(ToolItem.Font, If(value, FontStyle.Bold, FontStyle.Regular))
+            End Set
+        End Property
     End Class
 
     ''' <summary>Shows a line of text.</summary>
@@ -704,6 +712,23 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public ReadOnly Property MonthCalendar As New MonthCalendarSettings
         Public ReadOnly Property ButtonDropDown As New DropDownButtonSettings
         Public Property IsPopupCalendarOpen As Boolean
+        Private empty As Boolean
+        ''' <summary>DateTime.MinValue is no date: the box then shows empty until a date is picked.</summary>
+        Public Shadows Property Value As Date
+            Get
+                Return If(empty, Date.MinValue, MyBase.Value)
+            End Get
+            Set(ByVal v As Date)
+                empty = (v = Date.MinValue)
+                CustomFormat = If(empty, " ", Nothing)
+                Format = If(empty, DateTimePickerFormat.Custom, DateTimePickerFormat.Short)
+                If Not empty Then MyBase.Value = v
+            End Set
+        End Property
+        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
+            If empty Then Value = MyBase.Value
+            MyBase.OnValueChanged(e)
+        End Sub
     End Class
 
 End Namespace
