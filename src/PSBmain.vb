@@ -26,4 +26,10 @@ Partial Public Class PSBmain
     Private Sub MenuItem_KH_KHCZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_KH_KHCZ.Click, GongNengBar_KeHuChongZhi.Click
         Call New Form_KeHuChongZhi().Show(Me)
     End Sub
+
+    Private Sub MenuItem_TJ_XFHZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_TJ_XFHZ.Click, GongNengBar_XFHZ.Click
+        If PanelDockContainer_XFHZ.Controls.Count = 0 Then PanelDockContainer_XFHZ.Controls.Add(New UserControl_XFHZ With {.Dock = DockStyle.Fill})
+        PanelDockContainer_XFHZ.Show()
+        PanelDockContainer_XFHZ.BringToFront()
+    End Sub
 End Class
