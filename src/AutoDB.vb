@@ -27,8 +27,15 @@ Public Class AutoDB
     Private Sub TextBoxX_Path_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxX_Path.TextChanged
     End Sub
 
-    Private Sub CheckBox_QiYong_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_QiYong_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxX_QiYong.CheckedChanged
         Me.CheckBoxX_QiYong.Text = IIf(Me.CheckBoxX_QiYong.Checked, "启用定时自动备份", "禁用定时自动备份")
+    End Sub
+
+    Private Sub AutoDB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.CheckBoxX_QiYong.Checked = ZD.ShuXing_DingShiBF
+        Me.TextBoxX_Path.Text = ZD.ShuXing_Lujing
+        Me.IntegerInput_ShuLiang.Value = ZD.ShuXing_LingCun_Date
+        Me.CheckBoxX_ShuLiang.Checked = ZD.ShuXing_IsLingCun_Date
     End Sub
 
     ''' <summary>

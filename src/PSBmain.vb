@@ -14,4 +14,16 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub ButtonItem_SJ_SZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_SJ_SZ.Click
+        Using f As New AutoDB
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub MenuIten_XiTong_YeWuZiLiao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_YeWuZiLiao.Click
+        Using f As New BasicDataForm
+            f.ShowDialog(Me)
+        End Using
+    End Sub
 End Class

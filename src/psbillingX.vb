@@ -28,6 +28,7 @@ Module psbillingX
             If ShareClass.DBfileNameDef Is Nothing Then ShareClass.DBfileNameDef = Path.Combine(folder, "psbilling.db")
             If ShareClass.DBfileName Is Nothing Then ShareClass.DBfileName = ShareClass.DBfileNameDef
             If ShareClass.CuUser.Name1 Is Nothing Then ShareClass.CuUser.Name1 = Environment.UserName
+            If File.Exists(ShareClass.configXML) Then ZD = SheZhi.Serializer.Deserialize(New StringReader(File.ReadAllText(ShareClass.configXML)))
             If Not File.Exists(ShareClass.DBfileName) Then
                 For Each statement As String In Schema
                     ModifyData(statement)
@@ -81,4 +82,24 @@ Module psbillingX
         ModifyData("INSERT INTO " + table + " (" + fields + ") VALUES (" + values + ")")
     End Sub
 #End Region
+
+    ''' <summary>The program's settings, read back by Startup and written by ZD.Save().</summary>
+    Public ZD As New SheZhi
 End Module
+
+''' <summary>Settings kept as XML in ShareClass.configXML: automatic backup (AutoDB) and the basic-data options.</summary>
+Public Class SheZhi
+    Friend Shared ReadOnly Serializer As New Xml.Serialization.XmlSerializer(GetType(SheZhi))
+    Public ShuXing_DingShiBF As Boolean
+    Public ShuXing_Lujing As String = ""
+    Public ShuXing_LingCun_Date As Integer
+    Public ShuXing_IsLingCun_Date As Boolean
+    Public XuanXiang_ZZ, XuanXiang_SM, XuanXiang_LS As Boolean
+    Public XuanXiang_A, XuanXiang_B, XuanXiang_C As Integer
+
+    Public Sub Save()
+        Using w As New StreamWriter(ShareClass.configXML)
+            Serializer.Serialize(w, Me)
+        End Using
+    End Sub
+End Class

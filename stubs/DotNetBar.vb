@@ -576,10 +576,13 @@ Namespace DevComponents.DotNetBar
         Inherits ButtonItem
     End Class
 
+    ''' <summary>A tab's button in its TabControl's header; clicking it brings its AttachedControl to the front.</summary>
     Public Class TabItem
-        Inherits Component
-        Public Property Name As String
-        Public Property Text As String
+        Inherits BaseItem
+        Public Sub New()
+            MyBase.New(New ToolStripButton)
+            AddHandler ToolItem.Click, Sub(s, e) AttachedControl.BringToFront()
+        End Sub
         Public Property AttachedControl As Control
     End Class
 
@@ -588,8 +591,19 @@ Namespace DevComponents.DotNetBar
         Public Property TabItem As TabItem
     End Class
 
+    ''' <summary>Shows its Tabs in a header strip above its panels; the first panel added shows first.</summary>
     Public Class TabControl
         Inherits Panel
+        Private ReadOnly Header As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden}
+        Public ReadOnly Tabs As SubItemsCollection
+        Public Sub New()
+            Controls.Add(Header)
+            Tabs = New SubItemsCollection(Function() Header.Items)
+        End Sub
+        Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            Header.SendToBack()
+        End Sub
     End Class
 
 End Namespace
