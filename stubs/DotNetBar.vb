@@ -688,6 +688,11 @@ Namespace DevComponents.Editors
                 Maximum = v
             End Set
         End Property
+        ''' <summary>Takes the typed number when focus leaves, as the library's control does; Mono's keeps only the text.</summary>
+        Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
+            ValidateEditText()
+            MyBase.OnLostFocus(e)
+        End Sub
     End Class
 
     Public Class ComboItem
