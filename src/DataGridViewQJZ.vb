@@ -26,4 +26,22 @@ Public Class DataGridViewQJZ
         Return (rows + PageSize - 1) \ PageSize
     End Function
 
+    ''' <summary>Raised when the bound rows are made anew: a new source, or its filter or sort changed.</summary>
+    Public Event FilteringChanged As EventHandler
+
+    Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+        MyBase.OnDataBindingComplete(e)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then RaiseEvent FilteringChanged(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The current cell as (column, row); setting it makes that cell current.</summary>
+    Public Shadows Property CurrentCellAddress As Point
+        Get
+            Return MyBase.CurrentCellAddress
+        End Get
+        Set(ByVal value As Point)
+            CurrentCell = Me(value.X, value.Y)
+        End Set
+    End Property
+
 End Class

@@ -27,7 +27,7 @@ Public Class Form_DSK
             Dim rr As CheckBoxItem() = {CheckBoxX_FenYe, CheckBoxItem_PL, CheckBoxItem_ZT}
 
             rzdjz(rr)
-            psbpy.ClsJY.RZ(Home_Login.Login_User, YHRZCount, "审计数款>" & sender.name, psbpy.ClsJY.Tianjia, "", 3)
+            psbpy.ClsJY.RZ(ShareClass.CuUser.Name1, YHRZCount, "审计数款>" & sender.name, psbpy.ClsJY.Tianjia, "", 3)
 
             ItemContainer1.Visible = psbpy.ClsJY.IsZTTZ
             ItemContainer1.Enabled = psbpy.ClsJY.IsZTTZ
@@ -98,6 +98,10 @@ Public Class Form_DSK
         End If
 
 
+    End Sub
+
+    Private Sub TextBoxX_JR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX_JR.KeyPress
+        Set_JE_Key(sender, e, TextBoxX_JR)
     End Sub
 #End Region
     Private Sub DataGridViewQJZ1_FilteringChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridViewQJZ1.FilteringChanged

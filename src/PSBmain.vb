@@ -14,4 +14,8 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub ButtonItem_GJ_DSK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_DSK.Click
+        Form_DSK.Show()
+    End Sub
 End Class

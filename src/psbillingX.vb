@@ -10,7 +10,8 @@ Module psbillingX
     ''' <summary>The schema of a new data file: only the tables and columns that the code uses.</summary>
     Private ReadOnly Schema As String() = {
         "CREATE TABLE DingE (ID INTEGER, XuHao INTEGER, DateA DATETIME, LeiBei TEXT, MingCheng TEXT, JinEr TEXT, BeiZhu TEXT, CZY TEXT, DateB DATETIME)",
-        "CREATE TABLE CangKu (Catalog TEXT, Name TEXT)"}
+        "CREATE TABLE CangKu (Catalog TEXT, Name TEXT)",
+        "CREATE TABLE CaoZuoRiZhi (CZY TEXT, NeiRong TEXT, DongZuo TEXT, BeiZhu TEXT, LeiXing INTEGER, ShiJian DATETIME)"}
 
     ''' <summary>
     ''' Sets the paths not set yet and creates the data file where it is missing. Called from many
@@ -81,4 +82,15 @@ Module psbillingX
         ModifyData("INSERT INTO " + table + " (" + fields + ") VALUES (" + values + ")")
     End Sub
 #End Region
+
+    ''' <summary>Runs SQL whose ? marks take the values, in order.</summary>
+    Public Sub ModifyData(ByVal sql As String, ByVal ParamArray values As Object())
+        Dim conn = Connect()
+        Try
+            Dim cmd As New ADODB.Command With {.ActiveConnection = conn, .CommandText = sql}
+            cmd.Execute(Nothing, values)
+        Finally
+            conn.Close()
+        End Try
+    End Sub
 End Module
