@@ -31,7 +31,9 @@ Public Class DataGridViewQJZ
 
     Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
         MyBase.OnDataBindingComplete(e)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then RaiseEvent FilteringChanged(Me, EventArgs.Empty)
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.Reset Then Return
+        ' Raised once the binding has settled: Mono adds a bound grid's last row after this event.
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() RaiseEvent FilteringChanged(Me, EventArgs.Empty))) Else RaiseEvent FilteringChanged(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>The current cell as (column, row); setting it makes that cell current.</summary>

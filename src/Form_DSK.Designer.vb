@@ -58,7 +58,7 @@ Partial Class Form_DSK
         '
         'TextBoxX_JR
         '
-        Me.TextBoxX_JR.Location = New System.Drawing.Point(50, 2)
+        Me.TextBoxX_JR.Location = New System.Drawing.Point(0, 0)
         Me.TextBoxX_JR.Name = "TextBoxX_JR"
         Me.TextBoxX_JR.Size = New System.Drawing.Size(120, 21)
         Me.TextBoxX_JR.TabIndex = 0

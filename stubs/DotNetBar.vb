@@ -284,7 +284,7 @@ Namespace DevComponents.DotNetBar
         Inherits HostItem
         Public Event CheckedChanged As EventHandler
         Public Sub New()
-            MyBase.New(New CheckBox With {.AutoSize = True, .BackColor = Color.Transparent})
+            MyBase.New(New CheckBox With {.AutoSize = True})
             AddHandler Hosted.TextChanged, Sub(s, e) ToolItem.Width = Hosted.PreferredSize.Width
             AddHandler CType(Hosted, CheckBox).CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(Me, e)
         End Sub
