@@ -25,7 +25,7 @@ Namespace Global.psbpy
 
         ''' <summary>Appends the error, with the time, to err.log beside the data file.</summary>
         Public Shared Sub WriteErr(ByVal message As String, ByVal stackTrace As String)
-            Dim file = IO.Path.Combine(IO.Path.GetDirectoryName(IO.Path.GetFullPath(PSBillingTrial.ShareClass.DBfileName)), "err.log")
+            Dim file = IO.Path.Combine(IO.Path.GetDirectoryName(PSBillingTrial.ShareClass.DBfileName), "err.log")
             IO.File.AppendAllText(file, Now.ToString("yyyy-MM-dd HH:mm:ss") + " " + message + vbCrLf + stackTrace + vbCrLf)
         End Sub
     End Class
