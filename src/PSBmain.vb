@@ -44,4 +44,8 @@ Partial Public Class PSBmain
             f.ShowDialog(Me)
         End Using
     End Sub
+
+    Private Sub ButtonItem_GJ_DSK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_DSK.Click
+        Form_DSK.Show()
+    End Sub
 End Class
