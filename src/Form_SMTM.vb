@@ -11,4 +11,9 @@ Partial Public Class Form_SMTM
         CloseForm()
     End Sub
 
+    Private Sub CloseForm()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
 End Class

@@ -3,6 +3,71 @@ Partial Class Form_WJJ
     Inherits DevComponents.DotNetBar.Office2007Form
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        Me.QjzTreeExplorerX = New PSBillingTrial.QJZTreeExplorer()
+        Me.QjzListViewX = New PSBillingTrial.QJZListView()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.QjzTreeExplorerX)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.QjzListViewX)
+        Me.SplitContainer1.Size = New System.Drawing.Size(900, 560)
+        Me.SplitContainer1.SplitterDistance = 260
+        Me.SplitContainer1.TabIndex = 0
+        '
+        'QjzTreeExplorerX
+        '
+        Me.QjzTreeExplorerX.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.QjzTreeExplorerX.Location = New System.Drawing.Point(0, 0)
+        Me.QjzTreeExplorerX.Name = "QjzTreeExplorerX"
+        Me.QjzTreeExplorerX.Size = New System.Drawing.Size(260, 560)
+        Me.QjzTreeExplorerX.TabIndex = 0
+        '
+        'QjzListViewX
+        '
+        Me.QjzListViewX.Columns.Add("文件名", 260)
+        Me.QjzListViewX.Columns.Add("大小", 100)
+        Me.QjzListViewX.Columns.Add("修改时间", 160)
+        Me.QjzListViewX.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.QjzListViewX.FullRowSelect = True
+        Me.QjzListViewX.Location = New System.Drawing.Point(0, 0)
+        Me.QjzListViewX.Name = "QjzListViewX"
+        Me.QjzListViewX.Size = New System.Drawing.Size(636, 560)
+        Me.QjzListViewX.TabIndex = 0
+        Me.QjzListViewX.View = System.Windows.Forms.View.Details
+        '
+        'Form_WJJ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 560)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.Name = "Form_WJJ"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "文件夹"
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
     Friend WithEvents DataGridViewX_QingDan As PSBillingTrial.DataGridViewQJZ
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

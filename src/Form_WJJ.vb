@@ -41,8 +41,22 @@ Partial Class Form_WJJ
     ''' <summary>
     ''' Each selection change in the tree rebuilds the whole list view.
     ''' </summary>
-    Private Sub QjzTreeViewX1_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs)
+    Private Sub QjzTreeViewX1_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles QjzTreeExplorerX.AfterSelect
         LoadListView()
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
+        oColumnSorter = New ListViewColumnSorter
+        QjzListViewX.ListViewItemSorter = oColumnSorter
+    End Sub
+
+    ''' <summary>Lists the files of the folder selected in the tree.</summary>
+    Private Sub LoadListView()
+        QjzListViewX.Items.Clear()
+        For Each f In New System.IO.DirectoryInfo(CStr(QjzTreeExplorerX.SelectedNode.Tag)).GetFiles()
+            QjzListViewX.Items.Add(New ListViewItem(New String() {f.Name, f.Length.ToString, f.LastWriteTime.ToString}))
+        Next
     End Sub
     ''' <summary>
     ''' A shared constructor runs once, before the first instance is created or any shared member is

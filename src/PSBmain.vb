@@ -14,4 +14,10 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub MenuItem_YW_YWKD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_YW_YWKD.Click, GongNengBar_YeWuKaiDan.Click
+        If PanelDockContainer_YWKD.Controls.Count = 0 Then PanelDockContainer_YWKD.Controls.Add(New UserControl_YWKD With {.Dock = DockStyle.Fill})
+        PanelDockContainer_YWKD.Show()
+        PanelDockContainer_YWKD.BringToFront()
+    End Sub
 End Class

@@ -17,6 +17,181 @@ Partial Class UserControl_YWKD
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.DataGridViewX_QingDan = New PSBillingTrial.DataGridViewQJZ()
+        Me.QD_ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_XuHao = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.XZ = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.SLT = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.QD_LeiBie = New PSBillingTrial.DataGridViewComboEditBoxColumn()
+        Me.QD_MingCheng = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_GuiGe = New PSBillingTrial.DataGridViewComboEditBoxColumn()
+        Me.QD_ChangDu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_KuanDu = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_ShuLiang = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_MianJi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_DanWei = New PSBillingTrial.DataGridViewComboEditBoxColumn()
+        Me.QD_FuJia = New PSBillingTrial.DataGridViewComboEditBoxColumn()
+        Me.QD_CaiLiao = New PSBillingTrial.DataGridViewComboEditBoxColumn()
+        Me.QD_DanJia = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_JinEr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CustomerName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QD_ShuoMing = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BarCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Bar_YWQD = New DevComponents.DotNetBar.Bar()
+        Me.ButtonItem_SMTM = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_SMTM2 = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_WJJ = New DevComponents.DotNetBar.ButtonItem()
+        CType(Me.DataGridViewX_QingDan, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DataGridViewX_QingDan
+        '
+        Me.DataGridViewX_QingDan.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.QD_ID, Me.QD_XuHao, Me.XZ, Me.SLT, Me.QD_LeiBie, Me.QD_MingCheng, Me.QD_GuiGe, Me.QD_ChangDu, Me.QD_KuanDu, Me.QD_ShuLiang, Me.QD_MianJi, Me.QD_DanWei, Me.QD_FuJia, Me.QD_CaiLiao, Me.QD_DanJia, Me.QD_JinEr, Me.CustomerName, Me.QD_ShuoMing, Me.BarCode})
+        Me.DataGridViewX_QingDan.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridViewX_QingDan.Location = New System.Drawing.Point(0, 25)
+        Me.DataGridViewX_QingDan.Name = "DataGridViewX_QingDan"
+        Me.DataGridViewX_QingDan.RowHeadersWidth = 30
+        Me.DataGridViewX_QingDan.Size = New System.Drawing.Size(900, 475)
+        Me.DataGridViewX_QingDan.TabIndex = 1
+        '
+        'QD_ID
+        '
+        Me.QD_ID.HeaderText = "清单ID"
+        Me.QD_ID.Name = "QD_ID"
+        Me.QD_ID.Visible = False
+        '
+        'QD_XuHao
+        '
+        Me.QD_XuHao.HeaderText = "序号"
+        Me.QD_XuHao.Name = "QD_XuHao"
+        '
+        'XZ
+        '
+        Me.XZ.HeaderText = "选择"
+        Me.XZ.Name = "XZ"
+        '
+        'SLT
+        '
+        Me.SLT.HeaderText = "缩略图"
+        Me.SLT.Name = "SLT"
+        '
+        'QD_LeiBie
+        '
+        Me.QD_LeiBie.HeaderText = "类别"
+        Me.QD_LeiBie.Name = "QD_LeiBie"
+        '
+        'QD_MingCheng
+        '
+        Me.QD_MingCheng.HeaderText = "名称"
+        Me.QD_MingCheng.Name = "QD_MingCheng"
+        '
+        'QD_GuiGe
+        '
+        Me.QD_GuiGe.HeaderText = "规格"
+        Me.QD_GuiGe.Name = "QD_GuiGe"
+        '
+        'QD_ChangDu
+        '
+        Me.QD_ChangDu.HeaderText = "长度"
+        Me.QD_ChangDu.Name = "QD_ChangDu"
+        '
+        'QD_KuanDu
+        '
+        Me.QD_KuanDu.HeaderText = "宽度"
+        Me.QD_KuanDu.Name = "QD_KuanDu"
+        '
+        'QD_ShuLiang
+        '
+        Me.QD_ShuLiang.HeaderText = "数量"
+        Me.QD_ShuLiang.Name = "QD_ShuLiang"
+        '
+        'QD_MianJi
+        '
+        Me.QD_MianJi.HeaderText = "面积"
+        Me.QD_MianJi.Name = "QD_MianJi"
+        '
+        'QD_DanWei
+        '
+        Me.QD_DanWei.HeaderText = "单位"
+        Me.QD_DanWei.Name = "QD_DanWei"
+        '
+        'QD_FuJia
+        '
+        Me.QD_FuJia.HeaderText = "附加"
+        Me.QD_FuJia.Name = "QD_FuJia"
+        '
+        'QD_CaiLiao
+        '
+        Me.QD_CaiLiao.HeaderText = "材料"
+        Me.QD_CaiLiao.Name = "QD_CaiLiao"
+        '
+        'QD_DanJia
+        '
+        Me.QD_DanJia.HeaderText = "单价"
+        Me.QD_DanJia.Name = "QD_DanJia"
+        '
+        'QD_JinEr
+        '
+        Me.QD_JinEr.HeaderText = "金额"
+        Me.QD_JinEr.Name = "QD_JinEr"
+        '
+        'CustomerName
+        '
+        Me.CustomerName.HeaderText = "客户名称"
+        Me.CustomerName.Name = "CustomerName"
+        '
+        'QD_ShuoMing
+        '
+        Me.QD_ShuoMing.HeaderText = "说明"
+        Me.QD_ShuoMing.Name = "QD_ShuoMing"
+        '
+        'BarCode
+        '
+        Me.BarCode.HeaderText = "条码"
+        Me.BarCode.Name = "BarCode"
+        Me.BarCode.Visible = False
+        '
+        'Bar_YWQD
+        '
+        Me.Bar_YWQD.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Bar_YWQD.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_SMTM, Me.ButtonItem_SMTM2, Me.ButtonItem_WJJ})
+        Me.Bar_YWQD.Location = New System.Drawing.Point(0, 0)
+        Me.Bar_YWQD.Name = "Bar_YWQD"
+        Me.Bar_YWQD.Size = New System.Drawing.Size(900, 25)
+        Me.Bar_YWQD.TabIndex = 0
+        Me.Bar_YWQD.TabStop = False
+        Me.Bar_YWQD.Text = "业务清单"
+        '
+        'ButtonItem_SMTM
+        '
+        Me.ButtonItem_SMTM.Name = "ButtonItem_SMTM"
+        Me.ButtonItem_SMTM.Text = "扫描"
+        '
+        'ButtonItem_SMTM2
+        '
+        Me.ButtonItem_SMTM2.Name = "ButtonItem_SMTM2"
+        Me.ButtonItem_SMTM2.Text = "订单导入"
+        '
+        'ButtonItem_WJJ
+        '
+        Me.ButtonItem_WJJ.Name = "ButtonItem_WJJ"
+        Me.ButtonItem_WJJ.Text = "文件夹"
+        '
+        'UserControl_YWKD
+        '
+        Me.Controls.Add(Me.DataGridViewX_QingDan)
+        Me.Controls.Add(Me.Bar_YWQD)
+        Me.Name = "UserControl_YWKD"
+        Me.Size = New System.Drawing.Size(900, 500)
+        CType(Me.DataGridViewX_QingDan, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Bar_01 As DevComponents.DotNetBar.Bar
     Friend WithEvents LabelItem_ZH01 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelItem_ZH02 As DevComponents.DotNetBar.LabelItem

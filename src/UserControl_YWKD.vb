@@ -31,4 +31,21 @@ Public Class UserControl_YWKD
     Private dataValid As Boolean = False ' 数据是否合法
     Private lastDateTime As DateTime
 
+    Private Sub ButtonItem_SMTM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_SMTM.Click
+        Using f As New Form_SMTM
+            f.DateGridX = DataGridViewX_QingDan
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub ButtonItem_SMTM2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_SMTM2.Click
+        Dim f As New FormSMTM2
+        f.PB_Scan(DataGridViewX_QingDan)
+    End Sub
+
+    Private Sub ButtonItem_WJJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_WJJ.Click
+        Dim f As New Form_WJJ
+        f.DataGridX = DataGridViewX_QingDan
+        f.Show()
+    End Sub
 End Class

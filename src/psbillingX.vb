@@ -10,7 +10,8 @@ Module psbillingX
     ''' <summary>The schema of a new data file: only the tables and columns that the code uses.</summary>
     Private ReadOnly Schema As String() = {
         "CREATE TABLE DingE (ID INTEGER, XuHao INTEGER, DateA DATETIME, LeiBei TEXT, MingCheng TEXT, JinEr TEXT, BeiZhu TEXT, CZY TEXT, DateB DATETIME)",
-        "CREATE TABLE CangKu (Catalog TEXT, Name TEXT)"}
+        "CREATE TABLE CangKu (Catalog TEXT, Name TEXT)",
+        "CREATE TABLE YWY (Name TEXT)"}
 
     ''' <summary>
     ''' Sets the paths not set yet and creates the data file where it is missing. Called from many
@@ -81,4 +82,12 @@ Module psbillingX
         ModifyData("INSERT INTO " + table + " (" + fields + ") VALUES (" + values + ")")
     End Sub
 #End Region
+
+    ''' <summary>The salespeople's names, from the table YWY.</summary>
+    Public Function GetYWYName() As String()
+        Dim rs = ReadRecordset("select Name from YWY")
+        Dim names = (From r As DataRow In rs.Table.Rows Select CStr(r("Name"))).ToArray
+        rs.Close()
+        Return names
+    End Function
 End Module

@@ -91,6 +91,7 @@ Namespace DevComponents.DotNetBar
         Public Property Style As eDotNetBarStyle
         Public Property SymbolColor As Color
         Public Property SymbolSize As Single
+        Public Property FocusCuesEnabled As Boolean
     End Class
 
     Public Class PanelEx
@@ -264,6 +265,7 @@ Namespace DevComponents.DotNetBar
         Public Property BorderType As eBorderType
         Public Property SymbolColor As Color
         Public Property SymbolSize As Single
+        Public Property Style As eDotNetBarStyle
     End Class
 
     ''' <summary>Hosts a Windows Forms control in a bar.</summary>
@@ -399,6 +401,14 @@ Namespace DevComponents.DotNetBar
                 Combo.ItemHeight = value
             End Set
         End Property
+        Public Property DropDownWidth As Integer
+            Get
+                Return Combo.DropDownWidth
+            End Get
+            Set(ByVal value As Integer)
+                Combo.DropDownWidth = value
+            End Set
+        End Property
     End Class
 
     ''' <summary>A text box in a bar.</summary>
@@ -526,6 +536,11 @@ Namespace DevComponents.DotNetBar
         Public Property SingleLineColor As Color
         Public Property TabNavigation As Boolean
         Public Property AccessibleRoleX As AccessibleRole
+        Public Property HideWhenInactive As Boolean
+        Public Property LayoutOrientation As eOrientation
+        Public Property CanMultiSelectItems As Boolean
+        Public Property PaddingLeft As Integer
+        Public Property PaddingRight As Integer
         Public ReadOnly Property ColorScheme As New ColorScheme
         Public ReadOnly Property BackgroundStyle As New ElementStyle
     End Class
@@ -600,6 +615,7 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits TextBox
         Public ReadOnly Property Border As New ElementStyle
         Public Property WatermarkText As String
+        Public Property Style As eDotNetBarStyle
     End Class
 
     Public Class CheckBoxX

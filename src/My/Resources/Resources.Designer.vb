@@ -375,6 +375,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property K_save() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("K_save", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property kongbai() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("kongbai", resourceCulture)
