@@ -301,7 +301,7 @@ Partial Class FormSMTM2
         Me.Bar2.ColorScheme.DockSiteBackColor1 = System.Drawing.Color.White
         Me.Bar2.ColorScheme.DockSiteBackColor2 = System.Drawing.Color.White
         Me.Bar2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Bar2.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.LabelItem3, Me.LabelItem4, Me.ControlContainerItem1, Me.LabelItem5, Me.ControlContainerItem2, Me.LabelItem6, Me.ControlContainerItem3, Me.LabelItem7, Me.ItemContainer_Date, Me.LabelItem8, Me.ControlContainerItem_date1, Me.LabelItem9, Me.ControlContainerItem_date2})
+        Me.Bar2.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.LabelItem3, Me.ComboBoxItem_YWLB, Me.LabelItem4, Me.ControlContainerItem1, Me.LabelItem5, Me.ControlContainerItem2, Me.LabelItem6, Me.ControlContainerItem3, Me.LabelItem7, Me.ComboBoxItem_RiQi, Me.ItemContainer_Date, Me.LabelItem8, Me.ControlContainerItem_date1, Me.LabelItem9, Me.ControlContainerItem_date2})
         Me.Bar2.Location = New System.Drawing.Point(8, 0)
         Me.Bar2.Name = "Bar2"
         Me.Bar2.PaddingLeft = 5

@@ -54,7 +54,7 @@ Partial Class Form_WJJ
     ''' <summary>Lists the files of the folder selected in the tree.</summary>
     Private Sub LoadListView()
         QjzListViewX.Items.Clear()
-        For Each f In New System.IO.DirectoryInfo(CStr(QjzTreeExplorerX.SelectedNode.Tag)).GetFiles()
+        For Each f In New System.IO.DirectoryInfo(QjzTreeExplorerX.SelectedNode.Name).GetFiles()
             QjzListViewX.Items.Add(New ListViewItem(New String() {f.Name, f.Length.ToString, f.LastWriteTime.ToString}))
         Next
     End Sub

@@ -6,23 +6,21 @@ Imports DevComponents.DotNetBar
 Public Class QJZTreeExplorer
     Inherits System.Windows.Forms.TreeView
 
-    ''' <summary>Starts at the user's folder; each node keeps its folder's path in Tag.</summary>
+    ''' <summary>Starts at the user's folder; each node's Name is its folder's path.</summary>
     Public Sub New()
         AddFolder(Nodes, Environment.GetFolderPath(Environment.SpecialFolder.UserProfile))
     End Sub
 
     ''' <summary>Adds a folder's node with a placeholder child, so that it can open.</summary>
     Private Sub AddFolder(ByVal parent As TreeNodeCollection, ByVal path As String)
-        Dim node = parent.Add(System.IO.Path.GetFileName(path))
-        node.Tag = path
-        node.Nodes.Add("")
+        parent.Add(path, System.IO.Path.GetFileName(path)).Nodes.Add("")
     End Sub
 
     ''' <summary>Opening a folder for the first time lists its subfolders.</summary>
     Protected Overrides Sub OnBeforeExpand(ByVal e As TreeViewCancelEventArgs)
-        If e.Node.Nodes.Count = 1 AndAlso e.Node.Nodes(0).Tag Is Nothing Then
+        If e.Node.Nodes.Count = 1 AndAlso e.Node.Nodes(0).Name = "" Then
             e.Node.Nodes.Clear()
-            Dim folders = System.IO.Directory.GetDirectories(CStr(e.Node.Tag))
+            Dim folders = System.IO.Directory.GetDirectories(e.Node.Name)
             Array.Sort(folders)
             For Each folder In folders
                 AddFolder(e.Node.Nodes, folder)

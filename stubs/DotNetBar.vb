@@ -393,14 +393,8 @@ Namespace DevComponents.DotNetBar
                 Combo.DropDownHeight = value
             End Set
         End Property
+        ''' <summary>Kept, not passed on: under Mono a list with its own item height drops down blank.</summary>
         Public Property ItemHeight As Integer
-            Get
-                Return Combo.ItemHeight
-            End Get
-            Set(ByVal value As Integer)
-                Combo.ItemHeight = value
-            End Set
-        End Property
         Public Property DropDownWidth As Integer
             Get
                 Return Combo.DropDownWidth
@@ -507,6 +501,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A bar: menu bar, tool bar or status bar, on a ToolStrip.</summary>
     Public Class Bar
         Inherits ToolStrip
+        Implements ISupportInitialize
         Public Shadows ReadOnly Items As SubItemsCollection
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
@@ -541,6 +536,22 @@ Namespace DevComponents.DotNetBar
         Public Property CanMultiSelectItems As Boolean
         Public Property PaddingLeft As Integer
         Public Property PaddingRight As Integer
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        ''' <summary>A horizontal bar is as high as its items, whatever height the designer set.</summary>
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            Dim fit = MyBase.GetPreferredSize(proposedSize)
+            If Orientation = Orientation.Horizontal AndAlso MyBase.Items.Count > 0 Then
+                fit.Height = 0
+                For Each i As ToolStripItem In MyBase.Items
+                    fit.Height = Math.Max(fit.Height, i.GetPreferredSize(Size.Empty).Height + i.Margin.Vertical)
+                Next
+                fit.Height += Padding.Vertical
+            End If
+            Return fit
+        End Function
         Public ReadOnly Property ColorScheme As New ColorScheme
         Public ReadOnly Property BackgroundStyle As New ElementStyle
     End Class
