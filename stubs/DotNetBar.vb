@@ -501,7 +501,11 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A bar: menu bar, tool bar or status bar, on a ToolStrip.</summary>
     Public Class Bar
         Inherits ToolStrip
-        Implements ISupportInitialize
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Shadows ReadOnly Items As SubItemsCollection
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
@@ -536,10 +540,6 @@ Namespace DevComponents.DotNetBar
         Public Property CanMultiSelectItems As Boolean
         Public Property PaddingLeft As Integer
         Public Property PaddingRight As Integer
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
         ''' <summary>A horizontal bar is as high as its items, whatever height the designer set.</summary>
         Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
             Dim fit = MyBase.GetPreferredSize(proposedSize)

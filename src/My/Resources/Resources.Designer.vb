@@ -221,6 +221,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property DesignView() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("DesignView", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property djdy() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("djdy", resourceCulture)
@@ -326,6 +333,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property had() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("had", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property help() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("help", resourceCulture)
@@ -354,6 +368,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property K_save() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("K_save", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property key16() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("key16", resourceCulture)
@@ -371,13 +392,6 @@ Namespace My.Resources
         Friend ReadOnly Property KH02() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("KH02", resourceCulture)
-                Return CType(obj,System.Drawing.Bitmap)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property K_save() As System.Drawing.Bitmap
-            Get
-                Dim obj As Object = ResourceManager.GetObject("K_save", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
