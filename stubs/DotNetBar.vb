@@ -625,8 +625,8 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class TextBoxX
         Inherits TextBox
         Public ReadOnly Property Border As New ElementStyle
-        Public Property WatermarkText As String
         Public Property Style As eDotNetBarStyle
+        Public Property WatermarkText As String
     End Class
 
     Public Class CheckBoxX
