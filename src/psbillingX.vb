@@ -11,7 +11,8 @@ Module psbillingX
     Private ReadOnly Schema As String() = {
         "CREATE TABLE DingE (ID INTEGER, XuHao INTEGER, DateA DATETIME, LeiBei TEXT, MingCheng TEXT, JinEr TEXT, BeiZhu TEXT, CZY TEXT, DateB DATETIME)",
         "CREATE TABLE CangKu (Catalog TEXT, Name TEXT)",
-        "CREATE TABLE CaoZuoRiZhi (CZY TEXT, NeiRong TEXT, DongZuo TEXT, BeiZhu TEXT, LeiXing INTEGER, ShiJian DATETIME)"}
+        "CREATE TABLE CaoZuoRiZhi (CZY TEXT, NeiRong TEXT, DongZuo TEXT, BeiZhu TEXT, LeiXing INTEGER, ShiJian DATETIME)",
+        "CREATE TABLE YWY (Name TEXT)"}
 
     ''' <summary>
     ''' Sets the paths not set yet and creates the data file where it is missing. Called from many
@@ -97,6 +98,14 @@ Module psbillingX
             conn.Close()
         End Try
     End Sub
+
+    ''' <summary>The salespeople's names, from the table YWY.</summary>
+    Public Function GetYWYName() As String()
+        Dim rs = ReadRecordset("select Name from YWY")
+        Dim names = (From r As DataRow In rs.Table.Rows Select CStr(r("Name"))).ToArray
+        rs.Close()
+        Return names
+    End Function
 End Module
 
 ''' <summary>Settings kept as XML in ShareClass.configXML: automatic backup (AutoDB) and the basic-data options.</summary>

@@ -99,6 +99,7 @@ Namespace DevComponents.DotNetBar
         Public Property Style As eDotNetBarStyle
         Public Property SymbolColor As Color
         Public Property SymbolSize As Single
+        Public Property FocusCuesEnabled As Boolean
     End Class
 
     Public Class PanelEx
@@ -280,6 +281,7 @@ Namespace DevComponents.DotNetBar
         Public Property BorderType As eBorderType
         Public Property SymbolColor As Color
         Public Property SymbolSize As Single
+        Public Property Style As eDotNetBarStyle
     End Class
 
     ''' <summary>Hosts a Windows Forms control in a bar.</summary>
@@ -407,12 +409,14 @@ Namespace DevComponents.DotNetBar
                 Combo.DropDownHeight = value
             End Set
         End Property
+        ''' <summary>Kept, not passed on: under Mono a list with its own item height drops down blank.</summary>
         Public Property ItemHeight As Integer
+        Public Property DropDownWidth As Integer
             Get
-                Return Combo.ItemHeight
+                Return Combo.DropDownWidth
             End Get
             Set(ByVal value As Integer)
-                Combo.ItemHeight = value
+                Combo.DropDownWidth = value
             End Set
         End Property
     End Class
@@ -547,6 +551,23 @@ Namespace DevComponents.DotNetBar
         Public Property SingleLineColor As Color
         Public Property TabNavigation As Boolean
         Public Property AccessibleRoleX As AccessibleRole
+        Public Property HideWhenInactive As Boolean
+        Public Property LayoutOrientation As eOrientation
+        Public Property CanMultiSelectItems As Boolean
+        Public Property PaddingLeft As Integer
+        Public Property PaddingRight As Integer
+        ''' <summary>A horizontal bar is as high as its items, whatever height the designer set.</summary>
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            Dim fit = MyBase.GetPreferredSize(proposedSize)
+            If Orientation = Orientation.Horizontal AndAlso MyBase.Items.Count > 0 Then
+                fit.Height = 0
+                For Each i As ToolStripItem In MyBase.Items
+                    fit.Height = Math.Max(fit.Height, i.GetPreferredSize(Size.Empty).Height + i.Margin.Vertical)
+                Next
+                fit.Height += Padding.Vertical
+            End If
+            Return fit
+        End Function
         Public ReadOnly Property ColorScheme As New ColorScheme
         Public ReadOnly Property BackgroundStyle As New ElementStyle
     End Class
@@ -634,6 +655,7 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class TextBoxX
         Inherits TextBox
         Public ReadOnly Property Border As New ElementStyle
+        Public Property Style As eDotNetBarStyle
         Public Property WatermarkText As String
         Public Property PreventEnterBeep As Boolean
     End Class
