@@ -230,15 +230,15 @@ Partial Public Class Form_KZZB
         EditDaiKuanDate.ShowDialog()
         If EditDaiKuanDate.OkCancel = True Then
             Dim dd As DataTable
-            ' Read before the shift below, while XuHao values still match the grid.
-            dd = psbillingX.ReadData_dt("DingE", "XuHao>=" + CStr(SelectedXuHao), "ID")
+            ' The highest ID first: the new entry takes the next one, so no two entries share an ID.
+            dd = psbillingX.ReadData_dt("DingE", "1=1", "ID desc")
             psbillingX.RowCount = 1
             ' Shift every entry at or after the chosen position up by one so the new entry can
             ' take that position. For example, with row 5 selected, old 5, 6 and 7 become 6, 7 and
             ' 8, and the new entry is stored as 5.
             psbillingX.ModifyData("UPDATE DingE SET XuHao=XuHao+1 WHERE XuHao>=" + CStr(SelectedXuHao))
             ' The operator and the change date (yyyy-MM-dd) are stored with every new entry.
-            psbillingX.AddData("DingE", "ID,XuHao,DateA,LeiBei,MingCheng,JinEr,BeiZhu,CZY,DateB", "'" + dd.Rows.Count.ToString + "','" + CStr(SelectedXuHao) + "','" + EditDaiKuanDate.GetDateKUANADDEDIT + "','" + Replace(EditDaiKuanDate.ComboBoxEx_LeiBie.Text, "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.DaiKuanDate), "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.ProductAmount), "'", "''") + "','" + Replace(EditDaiKuanDate.TextBoxX_BeiZhu.Text, "'", "''") + "','" + users1.UserName + "','" + My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd") + "'")
+            psbillingX.AddData("DingE", "ID,XuHao,DateA,LeiBei,MingCheng,JinEr,BeiZhu,CZY,DateB", "'" + If(dd.Rows.Count = 0, 0, dd.Rows(0)("ID") + 1).ToString + "','" + CStr(SelectedXuHao) + "','" + EditDaiKuanDate.GetDateKUANADDEDIT + "','" + Replace(EditDaiKuanDate.ComboBoxEx_LeiBie.Text, "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.DaiKuanDate), "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.ProductAmount), "'", "''") + "','" + Replace(EditDaiKuanDate.TextBoxX_BeiZhu.Text, "'", "''") + "','" + users1.UserName + "','" + My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd") + "'")
             Load_Data()
             LabelX_count.Text = DataGridViewQJZ1.RowCount
             Try
@@ -375,5 +375,25 @@ Partial Public Class Form_KZZB
         YeNumber = 1
         Load_Data()
         Load_Yeshu()
+    End Sub
+    ' 开支类别
+    Private Sub ButtonItem_ADDKZLB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ADDKZLB.Click
+        Form_KZLB.ShowDialog()
+    End Sub
+    ''' <summary>Pages of the listed rows, ComboBoxEx_MeiYe rows a page (the grid's own paging rule).</summary>
+    Private ReadOnly Property ZongYeShu As Integer
+        Get
+            DataGridViewQJZ1.PageSize = CInt(Val(ComboBoxEx_MeiYe.Text))
+            Return DataGridViewQJZ1.GetPageCount()
+        End Get
+    End Property
+    ''' <summary>Shows only the rows of page YeNumber, and the page labels.</summary>
+    Private Sub Load_Yeshu()
+        Dim pages As Integer = ZongYeShu
+        For Each row As DataGridViewRow In DataGridViewQJZ1.Rows
+            row.Visible = DataGridViewQJZ1.PageSize <= 0 OrElse row.Index \ DataGridViewQJZ1.PageSize + 1 = YeNumber
+        Next
+        LabelX_DangQian.Text = "第" & YeNumber & "页"
+        LabelX_ZongYeShu.Text = "共" & pages & "页"
     End Sub
 End Class

@@ -14,4 +14,9 @@ Partial Public Class PSBmain
     Private Sub MenuIten_XiTong_Exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuIten_XiTong_Exit.Click
         Me.Close()
     End Sub
+
+    Private Sub ButtonItem_GJ_KZZB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_KZZB.Click, ToolItem_JiZhangBen.Click
+        Form_KZZB.Show()
+        Form_KZZB.Activate()
+    End Sub
 End Class
