@@ -60,7 +60,6 @@ Partial Class Form_KZZB
         Me.DataGridViewQJZ1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridViewQJZ1.Location = New System.Drawing.Point(0, 56)
         Me.DataGridViewQJZ1.Name = "DataGridViewQJZ1"
-        Me.DataGridViewQJZ1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridViewQJZ1.Size = New System.Drawing.Size(1000, 479)
         Me.DataGridViewQJZ1.TabIndex = 0
         '
@@ -68,7 +67,6 @@ Partial Class Form_KZZB
         '
         Me.ID.HeaderText = "ID"
         Me.ID.Name = "ID"
-        Me.ID.ValueType = GetType(Integer)
         '
         'XuHao
         '
@@ -86,31 +84,26 @@ Partial Class Form_KZZB
         '
         Me.LeiBei.HeaderText = "类别"
         Me.LeiBei.Name = "LeiBei"
-        Me.LeiBei.ValueType = GetType(String)
         '
         'MingCheng
         '
         Me.MingCheng.HeaderText = "名称"
         Me.MingCheng.Name = "MingCheng"
-        Me.MingCheng.ValueType = GetType(String)
         '
         'JinEr
         '
         Me.JinEr.HeaderText = "金额"
         Me.JinEr.Name = "JinEr"
-        Me.JinEr.ValueType = GetType(String)
         '
         'BeiZhu
         '
         Me.BeiZhu.HeaderText = "备注"
         Me.BeiZhu.Name = "BeiZhu"
-        Me.BeiZhu.ValueType = GetType(String)
         '
         'CZY
         '
         Me.CZY.HeaderText = "操作员"
         Me.CZY.Name = "CZY"
-        Me.CZY.ValueType = GetType(String)
         '
         'DateB
         '
@@ -131,7 +124,6 @@ Partial Class Form_KZZB
         'ComboBoxItem_Date
         '
         Me.ComboBoxItem_Date.ComboWidth = 100
-        Me.ComboBoxItem_Date.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxItem_Date.Items.AddRange(New Object() {"按日查询", "自定义查询"})
         Me.ComboBoxItem_Date.Name = "ComboBoxItem_Date"
         Me.ComboBoxItem_Date.Text = "按日查询"

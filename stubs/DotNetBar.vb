@@ -271,6 +271,8 @@ Namespace DevComponents.DotNetBar
         Inherits BaseItem
         Protected Sub New(ByVal control As Control)
             MyBase.New(New ToolStripControlHost(control))
+            ' Under Mono a hidden item leaves its control showing; hide it with the item.
+            AddHandler ToolItem.AvailableChanged, Sub(s, e) control.Visible = ToolItem.Available
         End Sub
         Protected ReadOnly Property Hosted As Control
             Get
@@ -287,6 +289,8 @@ Namespace DevComponents.DotNetBar
             MyBase.New(New CheckBox With {.AutoSize = True, .BackColor = Color.Transparent})
             AddHandler Hosted.TextChanged, Sub(s, e) ToolItem.Width = Hosted.PreferredSize.Width
             AddHandler CType(Hosted, CheckBox).CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(Me, e)
+            ' The host doesn't pass a click of its control on under Mono: the item's Click follows the check.
+            AddHandler Hosted.Click, Sub(s, e) ToolItem.PerformClick()
         End Sub
         Public Overrides Property Text As String
             Get
@@ -311,9 +315,19 @@ Namespace DevComponents.DotNetBar
         Inherits HostItem
         Public Event TextChanged As EventHandler
         Public Event SelectedIndexChanged As EventHandler
+        Private raising As Boolean
         Public Sub New()
             MyBase.New(New ComboBox)
-            AddHandler Combo.TextChanged, Sub(s, e) RaiseEvent TextChanged(Me, e)
+            ' A text that a TextChanged handler sets raises no TextChanged of its own.
+            AddHandler Combo.TextChanged, Sub(s, e)
+                                              If raising Then Return
+                                              raising = True
+                                              Try
+                                                  RaiseEvent TextChanged(Me, e)
+                                              Finally
+                                                  raising = False
+                                              End Try
+                                          End Sub
             AddHandler Combo.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
         End Sub
         Public ReadOnly Property Combo As ComboBox
@@ -466,6 +480,8 @@ Namespace DevComponents.DotNetBar
                     value.Location = Point.Empty
                     Hosted.Controls.Add(value)
                     AddHandler value.Resize, Sub(s, e) Hosted.Size = value.Size
+                    ' A hidden control takes no room in the bar.
+                    AddHandler Hosted.Layout, Sub(s, e) Hosted.Size = Hosted.GetPreferredSize(Size.Empty)
                 End If
             End Set
         End Property
