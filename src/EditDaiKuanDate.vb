@@ -43,9 +43,9 @@ Public Class EditDaiKuanDate
         End Get
     End Property
 
-    Public ReadOnly Property ProductAmount As Double
+    Public ReadOnly Property ProductAmount As Decimal
         Get
-            Return Val(TextBoxX_JinE.Text)
+            Return CDec(Val(TextBoxX_JinE.Text))
         End Get
     End Property
 
