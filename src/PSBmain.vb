@@ -54,4 +54,9 @@ Partial Public Class PSBmain
         PanelDockContainer_YWKD.Show()
         PanelDockContainer_YWKD.BringToFront()
     End Sub
+
+    Private Sub ButtonItem_GJ_KZZB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_KZZB.Click, ToolItem_JiZhangBen.Click
+        Form_KZZB.Show()
+        Form_KZZB.Activate()
+    End Sub
 End Class
