@@ -1,5 +1,6 @@
 ''' <summary>The expense ledger, opened from the main window's 工具 menu as a user would.</summary>
 Public Class LedgerTests
+    Implements IDisposable
     Private WithEvents Answer As New Timer With {.Interval = 30}
     Private category, entryName, amount, day As String
     Private main As PSBmain
@@ -24,6 +25,10 @@ Public Class LedgerTests
                 CType(f.AcceptButton, Button).PerformClick()
             End If
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answer.Dispose()
     End Sub
 
     Private Function OpenLedger() As Form_KZZB
