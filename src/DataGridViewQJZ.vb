@@ -26,6 +26,12 @@ Public Class DataGridViewQJZ
         Return (rows + PageSize - 1) \ PageSize
     End Function
 
+    ''' <summary>The page, from 1, that holds the row of the given index.</summary>
+    Public Function PageOf(ByVal rowIndex As Integer) As Integer
+        If PageSize <= 0 Then Return 1
+        Return rowIndex \ PageSize + 1
+    End Function
+
     ''' <summary>Raised when the bound rows are made anew: a new source, or its filter or sort changed.</summary>
     Public Event FilteringChanged As EventHandler
 

@@ -391,7 +391,7 @@ Partial Public Class Form_KZZB
     Private Sub Load_Yeshu()
         Dim pages As Integer = ZongYeShu
         For Each row As DataGridViewRow In DataGridViewQJZ1.Rows
-            row.Visible = DataGridViewQJZ1.PageSize <= 0 OrElse row.Index \ DataGridViewQJZ1.PageSize + 1 = YeNumber
+            row.Visible = DataGridViewQJZ1.PageOf(row.Index) = YeNumber
         Next
         LabelX_DangQian.Text = "第" & YeNumber & "页"
         LabelX_ZongYeShu.Text = "共" & pages & "页"

@@ -59,8 +59,8 @@ Namespace Global.psbpy
     Public Class ClsLicaiSK
         ''' <summary>The sum of the 金额 column (JinEr) over the rows of the page that holds the current row.</summary>
         Public Shared Function Get_PageCountJE(ByVal grid As PSBillingTrial.DataGridViewQJZ) As Decimal
-            Dim rows = grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
-            If grid.PageSize > 0 Then rows = rows.Skip((Math.Max(grid.CurrentCellAddress.Y, 0) \ grid.PageSize) * grid.PageSize).Take(grid.PageSize)
+            Dim page = grid.PageOf(Math.Max(grid.CurrentCellAddress.Y, 0))
+            Dim rows = grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso grid.PageOf(r.Index) = page)
             Dim sum As Decimal
             For Each r In rows
                 Dim v = r.Cells("JinEr").Value

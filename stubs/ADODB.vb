@@ -47,6 +47,11 @@ Namespace ADODB
             Return Nothing
         End Function
 
+        ''' <summary>Whether a declared column type holds dates (DATE, DATETIME).</summary>
+        Friend Shared Function IsDateType(ByVal declared As String) As Boolean
+            Return declared.ToUpperInvariant().StartsWith("DATE")
+        End Function
+
         Friend Shared Function DateText(ByVal d As Date) As String
             Return d.ToString(If(d.TimeOfDay = TimeSpan.Zero, "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss"), CultureInfo.InvariantCulture)
         End Function
@@ -67,7 +72,7 @@ Namespace ADODB
                     cmd.CommandText = "PRAGMA table_info([" + t + "])"
                     Using r = cmd.ExecuteReader()
                         While r.Read()
-                            If CStr(r("type")).ToUpperInvariant().StartsWith("DATE") Then dateColumns.Add({t, CStr(r("name"))})
+                            If IsDateType(CStr(r("type"))) Then dateColumns.Add({t, CStr(r("name"))})
                         End While
                     End Using
                 Next
@@ -115,7 +120,7 @@ Namespace ADODB
                 Return rs.Row(column)
             End Get
             Set(ByVal v As Object)
-                If rs.IsDateColumn(column) AndAlso Not TypeOf v Is Date Then v = Connection.ToDate(v)
+                If column.DataType Is GetType(Date) AndAlso Not TypeOf v Is Date Then v = Connection.ToDate(v)
                 rs.Row(column) = If(v, DBNull.Value)
             End Set
         End Property
@@ -147,7 +152,6 @@ Namespace ADODB
         Private position As Integer
         Private source As String
         Friend FirstColumn As Integer
-        Private dateColumns As New HashSet(Of String)
 
         Public Sub Open(ByVal sql As String, ByVal activeConnection As Connection)
             conn = activeConnection
@@ -162,8 +166,7 @@ Namespace ADODB
             Using cmd As New SqliteCommand(sql, conn.Sqlite)
                 Using r = cmd.ExecuteReader()
                     For i = 0 To r.FieldCount - 1
-                        Dim isDate = r.GetDataTypeName(i).ToUpperInvariant().StartsWith("DATE")
-                        If isDate Then dateColumns.Add(r.GetName(i))
+                        Dim isDate = Connection.IsDateType(r.GetDataTypeName(i))
                         Table.Columns.Add(r.GetName(i), If(isDate, GetType(Date), GetType(Object)))
                     Next
                     While r.Read()
@@ -175,7 +178,7 @@ Namespace ADODB
                             Catch ex As FormatException
                                 v = DBNull.Value
                             End Try
-                            If dateColumns.Contains(r.GetName(i)) AndAlso Not TypeOf v Is Date Then
+                            If Table.Columns(i).DataType Is GetType(Date) AndAlso Not TypeOf v Is Date Then
                                 Dim d = Connection.ToDate(If(TypeOf v Is String, v, Nothing))
                                 v = If(d.HasValue, CObj(d.Value), DBNull.Value)
                             End If
@@ -187,10 +190,6 @@ Namespace ADODB
             End Using
             Table.AcceptChanges()
         End Sub
-
-        Friend Function IsDateColumn(ByVal column As DataColumn) As Boolean
-            Return dateColumns.Contains(column.ColumnName)
-        End Function
 
         Friend ReadOnly Property Row As DataRow
             Get

@@ -215,6 +215,16 @@ Namespace DevComponents.DotNetBar
         Public Property AccessibleName As String
         Public Property AccessibleDescription As String
         Public Property AccessibleRole As AccessibleRole
+        ''' <summary>A width of its own, in place of the one that fits the item's content.</summary>
+        Protected Property FixedWidth As Integer
+            Get
+                Return ToolItem.Width
+            End Get
+            Set(ByVal value As Integer)
+                ToolItem.AutoSize = False
+                ToolItem.Width = value
+            End Set
+        End Property
         ''' <summary>Clicks the item as the user would.</summary>
         Public Sub PerformClick()
             ToolItem.PerformClick()
@@ -260,11 +270,10 @@ Namespace DevComponents.DotNetBar
         End Sub
         Public Property Width As Integer
             Get
-                Return ToolItem.Width
+                Return FixedWidth
             End Get
             Set(ByVal value As Integer)
-                ToolItem.AutoSize = False
-                ToolItem.Width = value
+                FixedWidth = value
             End Set
         End Property
         Public Property ForeColor As Color
@@ -384,11 +393,10 @@ Namespace DevComponents.DotNetBar
         End Property
         Public Property ComboWidth As Integer
             Get
-                Return ToolItem.Width
+                Return FixedWidth
             End Get
             Set(ByVal value As Integer)
-                ToolItem.AutoSize = False
-                ToolItem.Width = value
+                FixedWidth = value
             End Set
         End Property
         Public Property ComboBoxWidth As Integer
@@ -456,11 +464,10 @@ Namespace DevComponents.DotNetBar
         End Property
         Public Property TextBoxWidth As Integer
             Get
-                Return ToolItem.Width
+                Return FixedWidth
             End Get
             Set(ByVal value As Integer)
-                ToolItem.AutoSize = False
-                ToolItem.Width = value
+                FixedWidth = value
             End Set
         End Property
     End Class
