@@ -793,6 +793,9 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public ReadOnly Property ButtonDropDown As New DropDownButtonSettings
         Public Property IsPopupCalendarOpen As Boolean
         Private empty As Boolean
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         ''' <summary>DateTime.MinValue is no date: the box then shows empty until a date is picked.</summary>
         Public Shadows Property Value As Date
             Get
