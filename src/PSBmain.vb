@@ -28,9 +28,18 @@ Partial Public Class PSBmain
     End Sub
 
     Private Sub MenuItem_TJ_XFHZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_TJ_XFHZ.Click, GongNengBar_XFHZ.Click
-        If PanelDockContainer_XFHZ.Controls.Count = 0 Then PanelDockContainer_XFHZ.Controls.Add(New UserControl_XFHZ With {.Dock = DockStyle.Fill})
-        PanelDockContainer_XFHZ.Show()
-        PanelDockContainer_XFHZ.BringToFront()
+        ShowDocked(PanelDockContainer_XFHZ, Function() New UserControl_XFHZ)
+    End Sub
+
+    ''' <summary>Brings a docked panel to the front, putting its view in the first time.</summary>
+    Private Sub ShowDocked(ByVal panel As Control, ByVal makeView As Func(Of Control))
+        If panel.Controls.Count = 0 Then
+            Dim view As Control = makeView()
+            view.Dock = DockStyle.Fill
+            panel.Controls.Add(view)
+        End If
+        panel.Show()
+        panel.BringToFront()
     End Sub
 
     Private Sub ButtonItem_SJ_SZ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_SJ_SZ.Click
@@ -50,9 +59,7 @@ Partial Public Class PSBmain
     End Sub
 
     Private Sub MenuItem_YW_YWKD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem_YW_YWKD.Click, GongNengBar_YeWuKaiDan.Click
-        If PanelDockContainer_YWKD.Controls.Count = 0 Then PanelDockContainer_YWKD.Controls.Add(New UserControl_YWKD With {.Dock = DockStyle.Fill})
-        PanelDockContainer_YWKD.Show()
-        PanelDockContainer_YWKD.BringToFront()
+        ShowDocked(PanelDockContainer_YWKD, Function() New UserControl_YWKD)
     End Sub
 
     Private Sub ButtonItem_GJ_KZZB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_GJ_KZZB.Click, ToolItem_JiZhangBen.Click

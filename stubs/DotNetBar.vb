@@ -306,6 +306,15 @@ Namespace DevComponents.DotNetBar
                 Return CType(ToolItem, ToolStripControlHost).Control
             End Get
         End Property
+        ''' <summary>The hosted control's text.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return Hosted.Text
+            End Get
+            Set(ByVal value As String)
+                Hosted.Text = value
+            End Set
+        End Property
     End Class
 
     ''' <summary>A check box in a bar.</summary>
@@ -319,14 +328,6 @@ Namespace DevComponents.DotNetBar
             ' The host doesn't pass a click of its control on under Mono: the item's Click follows the check.
             AddHandler Hosted.Click, Sub(s, e) ToolItem.PerformClick()
         End Sub
-        Public Overrides Property Text As String
-            Get
-                Return Hosted.Text
-            End Get
-            Set(ByVal value As String)
-                Hosted.Text = value
-            End Set
-        End Property
         Public Property Checked As Boolean
             Get
                 Return CType(Hosted, CheckBox).Checked
@@ -361,14 +362,6 @@ Namespace DevComponents.DotNetBar
             Get
                 Return CType(Hosted, ComboBox)
             End Get
-        End Property
-        Public Overrides Property Text As String
-            Get
-                Return Combo.Text
-            End Get
-            Set(ByVal value As String)
-                Combo.Text = value
-            End Set
         End Property
         Public ReadOnly Property Items As ComboBox.ObjectCollection
             Get
@@ -453,14 +446,6 @@ Namespace DevComponents.DotNetBar
             Get
                 Return CType(Hosted, TextBox)
             End Get
-        End Property
-        Public Overrides Property Text As String
-            Get
-                Return Hosted.Text
-            End Get
-            Set(ByVal value As String)
-                Hosted.Text = value
-            End Set
         End Property
         Public Property TextBoxWidth As Integer
             Get
