@@ -74,6 +74,7 @@ Partial Class FormSMTM2
         Me.DataGridViewX_QingDan.AllowUserToResizeRows = False
         Me.DataGridViewX_QingDan.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
         Me.DataGridViewX_QingDan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridViewX_QingDan.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.QD_ID, Me.QD_XuHao, Me.XuanZe, Me.DateX, Me.CustomerName, Me.QD_LeiXing, Me.QD_MingCheng, Me.QD_GuiGe, Me.QD_ChangDu, Me.QD_KuanDu, Me.QD_ShuLiang, Me.QD_MianJi, Me.QD_DanWei, Me.QD_FuJia, Me.QD_CaiLiao, Me.QD_DanJia, Me.QD_JinEr, Me.QD_ShuoMing, Me.BarCode, Me.C_operator})
         Me.DataGridViewX_QingDan.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridViewX_QingDan.Location = New System.Drawing.Point(0, 0)
         Me.DataGridViewX_QingDan.Name = "DataGridViewX_QingDan"

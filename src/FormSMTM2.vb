@@ -38,6 +38,7 @@ Public Class FormSMTM2
             Me.Tag = 1
             Me.Cursor = Cursors.Arrow
         Catch ex As Exception
+            psbpy.ClsPSB.WriteErr(ex.Message, ex.StackTrace)
         End Try
     End Sub
 

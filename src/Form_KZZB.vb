@@ -181,7 +181,8 @@ Partial Public Class Form_KZZB
             Dim LeiBei As String
             LeiBei = ComboBoxItem_LB.Text
             ' The typed text is saved first because clearing the items also clears the text. It is
-            ' restored once the list is rebuilt.
+            ' restored once the list is rebuilt, with this handler off so the texts set here don't re-enter it.
+            RemoveHandler ComboBoxItem_LB.TextChanged, AddressOf ComboBoxItem_LB_TextChanged
             ComboBoxItem_LB.Text = ""
             ComboBoxItem_LB.Items.Clear()
             ComboBoxItem_LB.Items.Add("全部")
@@ -197,8 +198,12 @@ Partial Public Class Form_KZZB
             Loop
             dd.Close()
             ComboBoxItem_LB.Text = LeiBei
+            AddHandler ComboBoxItem_LB.TextChanged, AddressOf ComboBoxItem_LB_TextChanged
             Load_Data()
             Load_Yeshu()
+            For i = 1 To ZongYeShu
+                ComboBoxEx_YeHao.Items.Add(i)
+            Next
         End If
 
     End Sub
@@ -208,6 +213,9 @@ Partial Public Class Form_KZZB
         ComboBoxEx_YeHao.Items.Clear()
         Load_Data()
         Load_Yeshu()
+        For i = 1 To ZongYeShu
+            ComboBoxEx_YeHao.Items.Add(i)
+        Next
     End Sub
     ' 添加按钮事件
     Private Sub ButtonItem_ADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ADD.Click
@@ -248,6 +256,7 @@ Partial Public Class Form_KZZB
                 DataGridViewQJZ1.FirstDisplayedScrollingRowIndex = SelectedXuHao - 1
                 DataGridViewQJZ1.ClearSelection()
                 DataGridViewQJZ1.Rows(SelectedXuHao - 1).Selected = True
+            Catch ex As ArgumentOutOfRangeException
             Catch
                 MessageBox.Show("")
             End Try
@@ -297,6 +306,7 @@ Partial Public Class Form_KZZB
                     DataGridViewQJZ1.FirstDisplayedScrollingRowIndex = SelectedXuHao - 1
                     DataGridViewQJZ1.ClearSelection()
                     DataGridViewQJZ1.Rows(SelectedXuHao - 1).Selected = True
+                Catch ex As ArgumentOutOfRangeException
                 Catch
                     MessageBox.Show("")
                 End Try
@@ -316,8 +326,9 @@ Partial Public Class Form_KZZB
             Dim selectedrowcount As Integer = DataGridViewQJZ1.SelectedRows.Count
             If selectedrowcount > 0 Then
                 If MessageBox.Show("是否删除所选的" + selectedrowcount.ToString + "行记录?", "删除提示", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) = DialogResult.OK Then
-                    ' Each selected row is deleted by ID and the numbers above it are renumbered.
-                    For Each row As DataGridViewRow In DataGridViewQJZ1.SelectedRows
+                    ' Each selected row is deleted by ID and the numbers above it are renumbered, the
+                    ' highest 序号 first so the 序号 of the rows still to delete stay as the grid shows them.
+                    For Each row As DataGridViewRow In DataGridViewQJZ1.SelectedRows.Cast(Of DataGridViewRow).OrderByDescending(Function(r) CInt(r.Cells(1).Value))
                         psbillingX.RowCount = 1
                         psbillingX.ModifyData("DELETE  FROM DingE WHERE ID=" + row.Cells(0).Value.ToString())
                         ' Close the gap left by the deleted entry so the XuHao numbering stays
@@ -334,6 +345,7 @@ Partial Public Class Form_KZZB
                         DataGridViewQJZ1.FirstDisplayedScrollingRowIndex = SelectedXuHao - selectedrowcount
                         DataGridViewQJZ1.ClearSelection()
                         DataGridViewQJZ1.Rows(SelectedXuHao - selectedrowcount).Selected = True
+                    Catch ex As ArgumentOutOfRangeException
                     Catch
                         MessageBox.Show("")
                     End Try

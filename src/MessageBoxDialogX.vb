@@ -21,14 +21,14 @@ Partial Friend Class MessageBoxDialogX
     Public Declare Function DrawIconEx Lib "user32" (ByVal hdc As Integer, ByVal xLeft As Integer, ByVal yTop As Integer, ByVal hIcon As Integer, ByVal cxWidth As Integer, ByVal cyWidth As Integer, ByVal istepIfAniCur As Integer, ByVal hbrFlickerFreeDraw As Integer, ByVal diFlags As Integer) As Integer
 
     ''' <summary>
-    ''' EntryPoint names the user32 export explicitly, and CharSet.Unicode marshals the returned
-    ''' text as UTF-16.
+    ''' EntryPoint names the user32 export explicitly. The UTF-16 text stays in user32's memory, so it
+    ''' comes back as a pointer for Marshal.PtrToStringUni to read, never to free.
     ''' </summary>
     <DllImport("user32.dll", _
                SetLastError:=True, _
                CharSet:=CharSet.Unicode, _
                EntryPoint:="MB_GetString")> _
-    Private Shared Function MB_GetString(ByVal wBtn As Integer) As String
+    Private Shared Function MB_GetString(ByVal wBtn As Integer) As IntPtr
     End Function
 
     Private Enum DialogBoxCommandId

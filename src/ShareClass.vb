@@ -156,7 +156,7 @@ Public Class ShareClass
     ''' One filter string for a file dialog, with description and pattern alternating between bars,
     ''' so FilterIndex 1 is .xls, 2 .xlsx, 3 html, 4 PDF, 5 images and 6 all files.
     ''' </summary>
-    Public Shared FileFormatStr As String() = {"Excel97-2003 工作簿(*.xls)|*.xls|Excel 工作簿(*.xlsx)|*.xlsx|Html(*.html;*.htm)|*.html;*.htm|PDF文件(*.pdf)|*.pdf|图片文件(*.bmp;*.jpg;*.gif;*.png;*.tiff;*.emf;*.gif;*.wmf)|*.bmp;*.gif;*.jpg;*.tiff|所有文件(*.*)|*.*"}
+    Public Shared FileFormatStr As String() = {"Excel97-2003 工作簿(*.xls)|*.xls|Excel 工作簿(*.xlsx)|*.xlsx|Html(*.html;*.htm)|*.html;*.htm|PDF文件(*.pdf)|*.pdf|图片文件(*.bmp;*.jpg;*.gif;*.png;*.tiff;*.emf;*.gif;*.wmf)|*.bmp;*.jpg;*.gif;*.png;*.tiff;*.emf;*.wmf|所有文件(*.*)|*.*"}
 
     Public Shared gPinyinService As PinYin.PYService
 

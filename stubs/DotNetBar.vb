@@ -343,19 +343,9 @@ Namespace DevComponents.DotNetBar
         Inherits HostItem
         Public Event TextChanged As EventHandler
         Public Event SelectedIndexChanged As EventHandler
-        Private raising As Boolean
         Public Sub New()
             MyBase.New(New ComboBox)
-            ' A text that a TextChanged handler sets raises no TextChanged of its own.
-            AddHandler Combo.TextChanged, Sub(s, e)
-                                              If raising Then Return
-                                              raising = True
-                                              Try
-                                                  RaiseEvent TextChanged(Me, e)
-                                              Finally
-                                                  raising = False
-                                              End Try
-                                          End Sub
+            AddHandler Combo.TextChanged, Sub(s, e) RaiseEvent TextChanged(Me, e)
             AddHandler Combo.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
         End Sub
         Public ReadOnly Property Combo As ComboBox

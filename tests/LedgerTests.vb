@@ -86,6 +86,14 @@ Public Class LedgerTests
         Assert.Equal("9", row.Cells(5).Value)
         Assert.Equal(ShareClass.CuUser.Name1, row.Cells(7).Value)
         Assert.Equal(Today.ToShortDateString, row.Cells(8).Value)
+        Add(ledger, -1, "办公", "x")
+        Add(ledger, -1, "办公", "y")
+        ' Deleting several rows at once, the lower chosen last, leaves the 序号 of the rest contiguous.
+        ledger.DataGridViewQJZ1.ClearSelection()
+        ledger.DataGridViewQJZ1.Rows(2).Selected = True
+        ledger.DataGridViewQJZ1.Rows(0).Selected = True
+        ledger.ButtonItem_DEL.PerformClick()
+        Assert.Equal("0:x 1:paper A4", Shown(ledger))
         ledger.Close()
         main.Close()
     End Sub

@@ -41,6 +41,7 @@ Public Class OrderEntryTests
         Dim import = CType(Application.OpenForms("FormSMTM2"), FormSMTM2)
         Assert.Equal(New Object() {"张三", "李四"}, New ArrayList(import.ComboBoxItem_YWLB.Items).ToArray())
         Assert.Equal("本日", import.ComboBoxItem_RiQi.Text.Trim())
+        Assert.False(import.DataGridViewX_QingDan.Columns("QD_ID").Visible)
         import.Close()
 
         grid.CurrentCell = Nothing
