@@ -89,8 +89,7 @@ Public Class LedgerTests
         Add(ledger, -1, "办公", "x")
         Add(ledger, -1, "办公", "y")
         ' Deleting several rows at once, the lower chosen last, leaves the 序号 of the rest contiguous.
-        ledger.DataGridViewQJZ1.ClearSelection()
-        ledger.DataGridViewQJZ1.Rows(2).Selected = True
+        SelectRow(ledger, 2)
         ledger.DataGridViewQJZ1.Rows(0).Selected = True
         ledger.ButtonItem_DEL.PerformClick()
         Assert.Equal("0:x 1:paper A4", Shown(ledger))
