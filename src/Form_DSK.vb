@@ -16,7 +16,7 @@ Public Class Form_DSK
         psbillingX.Startup()
     End Sub
 
-    Private Sub DateInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_DSK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim YHRZCount As Integer
             SetSuperTooltip(Bar_DaoHang)
@@ -34,20 +34,19 @@ Public Class Form_DSK
 
             ' ##ppp is a SQL Server global temporary table, visible to all sessions. The drop runs
             ' last, so if it fails, the earlier setup is already done.
-            Dim sqlcol As String = "drop table ##ppp"
-            psbpy.ClsDS.OpreateDBBySql(sqlcol)
+            psbpy.ClsDS.OpreateDBBySql("drop table ##ppp")
         Catch ex As Exception
             psbpy.ClsPSB.WriteErr(ex.Message, ex.StackTrace)
         End Try
     End Sub
 
-    Private Sub DataGridViewQJZ_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewQJZ1.CellDoubleClick
+    Private Sub DataGridViewQJZ1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewQJZ1.CellDoubleClick
         ' Shares the edit button's handler so both paths edit the same way.
         Me.ButtonItem_EDIT.PerformClick()
 
     End Sub
 
-    Private Sub Form_DateInput_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Form_DSK_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         Dim str As String = Me.ComboBoxEx_YeHao.Text
         If str = "" Then Exit Sub
@@ -67,10 +66,7 @@ Public Class Form_DSK
 
 
         Dim flag As Boolean
-        Dim tbx As TextBox = sender
-
-        Dim temp_szh As String
-        temp_szh = tbx.Text
+        Dim boxText As String = CType(sender, TextBox).Text
 
         If e.KeyChar = Chr(8) Then  '退格
             flag = False
@@ -83,15 +79,9 @@ Public Class Form_DSK
             End If
 
         Else
-            flag = Cmpinput(e.KeyChar, temp_szh)
+            flag = Cmpinput(e.KeyChar, boxText)
 
-            If flag = True Then
-                If temp_szh.Length >= 0 Then
-                Else
-                    e.Handled = True
-                    Exit Sub
-                End If
-            Else
+            If flag = False Then
                 e.Handled = True
                 Exit Sub
             End If
