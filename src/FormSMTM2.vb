@@ -6,7 +6,7 @@ Public Class FormSMTM2
     Dim G_DataFile_MDB As String = ""
     Friend KHID As Long '当前客户编号
     Friend KHMC As String '当前客户名称
-    Friend DateGridX As DataGridViewQJZ
+    Friend DataGridX As DataGridViewQJZ
     Dim StateFlag As Boolean
 
     Shared Sub New()
@@ -15,7 +15,7 @@ Public Class FormSMTM2
 
     Friend Sub PB_Scan(ByVal DGX_QD As DataGridViewQJZ)
         Try
-            DateGridX = DGX_QD
+            DataGridX = DGX_QD
             Me.Show()
             ' Throws when the caller's grid has no current row; the catch then closes the form
             ' already shown.
@@ -46,8 +46,7 @@ Public Class FormSMTM2
     Private Sub JT_AdvancedSearch(ByVal Index As Integer)
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim Left_ID As Integer = DateGridX.Rows(0).Cells(0).Value
-            Dim SqlString As String = ""
+            Dim Left_ID As Integer = DataGridX.Rows(0).Cells(0).Value
 
             Me.Cursor = Cursors.Arrow
         Catch ex As Exception

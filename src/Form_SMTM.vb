@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 Partial Public Class Form_SMTM
-    Friend DateGridX As DataGridViewQJZ, KHname As String, KHID As Long
+    Friend DataGridX As DataGridViewQJZ, KHname As String, KHID As Long
 
     ''' <summary>
     ''' Wired to ButtonX1 through Handles; renaming that control breaks the link.

@@ -4,7 +4,7 @@ Imports DevComponents.DotNetBar
 Public Class Form_WJM
     Friend ListX As QJZListView
     Private MGCY() As String
-    Friend DatagridX As DataGridViewQJZ
+    Friend DataGridX As DataGridViewQJZ
     Friend Sel0 As Boolean = False
     Friend SelB As Boolean = False
     Friend silBFB As Integer

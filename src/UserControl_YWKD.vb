@@ -33,7 +33,7 @@ Public Class UserControl_YWKD
 
     Private Sub ButtonItem_SMTM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem_SMTM.Click
         Using f As New Form_SMTM
-            f.DateGridX = DataGridViewX_QingDan
+            f.DataGridX = DataGridViewX_QingDan
             f.ShowDialog(Me)
         End Using
     End Sub
