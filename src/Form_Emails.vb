@@ -22,7 +22,7 @@ Public Class Form_Emails
     ''' </summary>
     Private counter As Integer
 
-    Private Sub ButtonItemC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Close.Click
+    Private Sub ButtonItem_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Close.Click
         Me.Close()
     End Sub
 

@@ -41,7 +41,7 @@ Partial Class Form_WJJ
     ''' <summary>
     ''' Each selection change in the tree rebuilds the whole list view.
     ''' </summary>
-    Private Sub QjzTreeViewX1_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles QjzTreeExplorerX.AfterSelect
+    Private Sub QjzTreeExplorerX_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles QjzTreeExplorerX.AfterSelect
         LoadListView()
     End Sub
 
