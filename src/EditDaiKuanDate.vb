@@ -37,7 +37,7 @@ Public Class EditDaiKuanDate
     End Property
 
     ''' <summary>The entry's name.</summary>
-    Public ReadOnly Property DaiKuanDate As String
+    Public ReadOnly Property MingCheng As String
         Get
             Return TextBox2.Text
         End Get

@@ -31,7 +31,7 @@ Partial Public Class Form_KZZB
     ' Load Data Sub
     Private Sub Load_Data()
         psbillingX.UsingLocalDingE = True
-        Dim dd As New ADODB.Recordset
+        Dim dd As ADODB.Recordset
         ' CheckBoxItemA selects a date range instead of one day. CheckBoxItemB ignores the
         ' category filter. The four branches cover every combination.
         If CheckBoxItemA.Checked = False AndAlso CheckBoxItemB.Checked = False Then
@@ -46,11 +46,9 @@ Partial Public Class Form_KZZB
             psbillingX.SqlDingE = "  DingE.DateA between datevalue('" + DateTimeInput01.Text + "') AND datevalue('" + DateTimeInput02.Text + "')  order by DingE.DateA asc,DingE.LeiBei,DingE.XuHao asc"
         End If
         dd = psbillingX.ReadData("DingE")
-        Dim X1 As Integer = dd.RecordCount
-        Dim i As Integer
-        i = 1
+        Dim i As Integer = 1
         ' With no records this becomes an empty array.
-        SelectedRowsCount = New Integer(X1 - 1) {}
+        SelectedRowsCount = New Integer(dd.RecordCount - 1) {}
         With DataGridViewQJZ1
             .Rows.Clear()
             ' An empty recordset adds no rows and leaves the grid cleared.
@@ -99,7 +97,7 @@ Partial Public Class Form_KZZB
     End Sub
     ' 添加 开支类别
     Private Sub Add_KZRY()
-        Dim dd As New ADODB.Recordset
+        Dim dd As ADODB.Recordset
         ' "全部" is always the first item, followed by the categories sorted by name.
         ComboBoxItem_LB.ComboBoxWidth = 50
         users1.DBConnect()
@@ -178,15 +176,14 @@ Partial Public Class Form_KZZB
         YeNumber = 1
         ComboBoxEx_YeHao.Items.Clear()
         If ComboBoxItem_Date.Text = "自定义查询" Then
-            Dim LeiBei As String
-            LeiBei = ComboBoxItem_LB.Text
+            Dim LeiBei As String = ComboBoxItem_LB.Text
             ' The typed text is saved first because clearing the items also clears the text. It is
             ' restored once the list is rebuilt, with this handler off so the texts set here don't re-enter it.
             RemoveHandler ComboBoxItem_LB.TextChanged, AddressOf ComboBoxItem_LB_TextChanged
             ComboBoxItem_LB.Text = ""
             ComboBoxItem_LB.Items.Clear()
             ComboBoxItem_LB.Items.Add("全部")
-            Dim dd As New ADODB.Recordset
+            Dim dd As ADODB.Recordset
             dd = users1.ReadData("CangKu", "CangKu.Catalog='开支类别' order by CangKu.Name ")
             Do While (dd.RecordCount > 0 AndAlso dd.EOF = False)
                 ' "全部" is already added as the first item, so a stored category with that name is
@@ -220,9 +217,9 @@ Partial Public Class Form_KZZB
     ' 添加按钮事件
     Private Sub ButtonItem_ADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ADD.Click
         AddEdit = True
-        Dim selectedrowcount As Integer = DataGridViewQJZ1.SelectedCells.Count
+        Dim selectedcellcount As Integer = DataGridViewQJZ1.SelectedCells.Count
         Dim SelectedXuHao As Integer = 0
-        If selectedrowcount > 0 Then
+        If selectedcellcount > 0 Then
             ' If the selected cell is an Int32 cell, its value is the position. If the XuHao
             ' column is selected, that row's XuHao is read. Otherwise the position stays 0.
             If DataGridViewQJZ1.SelectedCells(0).ValueType.Name = "Int32" Then
@@ -246,7 +243,7 @@ Partial Public Class Form_KZZB
             ' 8, and the new entry is stored as 5.
             psbillingX.ModifyData("UPDATE DingE SET XuHao=XuHao+1 WHERE XuHao>=" + CStr(SelectedXuHao))
             ' The operator and the change date (yyyy-MM-dd) are stored with every new entry.
-            psbillingX.AddData("DingE", "ID,XuHao,DateA,LeiBei,MingCheng,JinEr,BeiZhu,CZY,DateB", "'" + If(dd.Rows.Count = 0, 0, dd.Rows(0)("ID") + 1).ToString + "','" + CStr(SelectedXuHao) + "','" + EditDaiKuanDate.GetDateKUANADDEDIT + "','" + Replace(EditDaiKuanDate.ComboBoxEx_LeiBie.Text, "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.DaiKuanDate), "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.ProductAmount), "'", "''") + "','" + Replace(EditDaiKuanDate.TextBoxX_BeiZhu.Text, "'", "''") + "','" + users1.UserName + "','" + My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd") + "'")
+            psbillingX.AddData("DingE", "ID,XuHao,DateA,LeiBei,MingCheng,JinEr,BeiZhu,CZY,DateB", "'" + If(dd.Rows.Count = 0, 0, dd.Rows(0)("ID") + 1).ToString + "','" + CStr(SelectedXuHao) + "','" + EditDaiKuanDate.GetDateKUANADDEDIT + "','" + Replace(EditDaiKuanDate.ComboBoxEx_LeiBie.Text, "'", "''") + "','" + Replace(EditDaiKuanDate.MingCheng, "'", "''") + "','" + Replace(CStr(EditDaiKuanDate.ProductAmount), "'", "''") + "','" + Replace(EditDaiKuanDate.TextBoxX_BeiZhu.Text, "'", "''") + "','" + users1.UserName + "','" + My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd") + "'")
             Load_Data()
             LabelX_count.Text = DataGridViewQJZ1.RowCount
             Try
@@ -292,12 +289,12 @@ Partial Public Class Form_KZZB
                 dd = psbillingX.ReadRecordset("select TOP 1 * from DingE WHERE ID =" + CStr(DataGridViewQJZ1.Item(0, DataGridViewQJZ1.SelectedCells(0).RowIndex).Value))
                 dd.Fields("DateA").Value = CDate(EditDaiKuanDate.GetDateKUANADDEDIT)
                 dd.Fields("LeiBei").Value = EditDaiKuanDate.ComboBoxEx_LeiBie.Text
-                dd.Fields("MingCheng").Value = EditDaiKuanDate.DaiKuanDate
+                dd.Fields("MingCheng").Value = EditDaiKuanDate.MingCheng
                 dd.Fields("JinEr").Value = EditDaiKuanDate.ProductAmount
                 dd.Fields("BeiZhu").Value = EditDaiKuanDate.TextBoxX_BeiZhu.Text
                 ' Edits overwrite the operator and change date with the current user and today.
                 dd.Fields("CZY").Value = users1.UserName
-                dd.Fields("DateB").Value = CStr(My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd"))
+                dd.Fields("DateB").Value = My.Computer.Clock.LocalTime.ToString("yyyy-MM-dd")
                 dd.Update()
                 dd.Close()
                 Load_Data()
@@ -376,7 +373,7 @@ Partial Public Class Form_KZZB
         End If
     End Sub
     '下一页
-    Private Sub ButtonItem_W_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_W.Click
+    Private Sub ButtonItem_W_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_W.Click
         If YeNumber < ZongYeShu Then
             YeNumber = YeNumber + 1
             Load_Yeshu()
