@@ -13,8 +13,7 @@ Namespace Global.psbpy
         ''' <summary>Writes each change of the check items into the operation log.</summary>
         Public Shared Sub rzdjz(ByVal items As DevComponents.DotNetBar.CheckBoxItem())
             For Each item In items
-                Dim i = item
-                AddHandler i.CheckedChanged, Sub(s, e) ClsJY.RZ(PSBillingTrial.ShareClass.CuUser.Name1, 0, i.Text, If(i.Checked, "勾选", "取消勾选"), "", 0)
+                AddHandler item.CheckedChanged, Sub(s, e) ClsJY.RZ(PSBillingTrial.ShareClass.CuUser.Name1, 0, item.Text, If(item.Checked, "勾选", "取消勾选"), "", 0)
             Next
         End Sub
 
