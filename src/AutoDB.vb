@@ -27,7 +27,7 @@ Public Class AutoDB
     Private Sub TextBoxX_Path_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxX_Path.TextChanged
     End Sub
 
-    Private Sub CheckBox_QiYong_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxX_QiYong.CheckedChanged
+    Private Sub CheckBoxX_QiYong_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxX_QiYong.CheckedChanged
         Me.CheckBoxX_QiYong.Text = IIf(Me.CheckBoxX_QiYong.Checked, "启用定时自动备份", "禁用定时自动备份")
     End Sub
 
